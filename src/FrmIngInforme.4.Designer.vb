@@ -1,0 +1,4 @@
+Partial Class FrmIngInforme
+    Inherits System.Windows.Forms.Form
+
+End Class

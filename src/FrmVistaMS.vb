@@ -1,0 +1,16 @@
+Imports System.Data.OleDb
+Public Class FrmVistaMS
+
+    Private Sub FrmVistaMS_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        FrmConsulta.Enabled = True
+        FrmConsulta.Focus()
+    End Sub
+
+    Private Sub FrmVistaMS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim Consulta As String = "Select * from CMS Where " + FiltroInformeEx
+        Dim Comando As New OleDb.OleDbDataAdapter(Consulta, "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=APPCC.mdb;Persist Security Info=False;JET OLEDB:DATABASE password=YOUR_DB_PASSWORD")
+        Comando.Fill(APPCCDataSet1.CMS)
+        Me.ReportViewer1.RefreshReport()
+
+    End Sub
+End Class
