@@ -42,7 +42,7 @@ Public Class FrmHS02
                 Next
             End If
         Next
-        If y = 0 Then
+        If y = 1 Then
             Textbox1.Text = Textbox1.Items.Item(0).ToString
 
         End If

@@ -245,17 +245,17 @@ Public Class FrmHS04
                 For i = 0 To (AppccDataSet.HS04.Rows.Count - 1)
                     If AppccDataSet.HS04.Rows(i).Item("Codigo") = CodigoVHEU1 Then AppccDataSet.HS04.Rows(i).Delete()
                 Next
-                Me.ControlTableAdapter.Update(Me.AppccDataSet.Control)
+                Me.HS04TableAdapter.Update(Me.AppccDataSet.HS04)
                 Me.HS04TableAdapter.Fill(Me.AppccDataSet.HS04)
                 For j = 0 To (AppccDataSet.HS04.Rows.Count - 1)
                     If AppccDataSet.HS04.Rows(j).Item("Codigo") = CodigoVHEU2 Then AppccDataSet.HS04.Rows(j).Delete()
                 Next
-                Me.ControlTableAdapter.Update(Me.AppccDataSet.Control)
+                Me.HS04TableAdapter.Update(Me.AppccDataSet.HS04)
                 Me.HS04TableAdapter.Fill(Me.AppccDataSet.HS04)
-                For y = 0 To (AppccDataSet.HEU.Rows.Count - 1)
+                For y = 0 To (AppccDataSet.HS04.Rows.Count - 1)
                     If AppccDataSet.HS04.Rows(y).Item("Codigo") = CodigoVHEU3 Then AppccDataSet.HS04.Rows(y).Delete()
                 Next
-                Me.ControlTableAdapter.Update(Me.AppccDataSet.Control)
+                Me.HS04TableAdapter.Update(Me.AppccDataSet.HS04)
                 Me.HS04TableAdapter.Fill(Me.AppccDataSet.HS04)
             End If
             'Boton de Cancelar y Cerrar

@@ -113,7 +113,7 @@ Partial Public Class FrmHS16
     End Sub
 
     Private Sub BtnS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnS.Click
-        If TabControl1.SelectedIndex < 9 Then
+        If TabControl1.SelectedIndex < TabControl1.TabCount - 1 Then
             TabControl1.SelectedIndex = TabControl1.SelectedIndex + 1
         End If
     End Sub

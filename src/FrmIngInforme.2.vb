@@ -537,7 +537,7 @@ Partial Public Class FrmIngInforme
     ''' These codes are built once, when this handler runs, unlike the menu codes built on each
     ''' click. If the hub stays open past midnight, they still carry the earlier day.
     ''' </summary>
-    Private Sub FrmIngInforme_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmIngInforme_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CodigoControlPlagas = Date.Today.Date & "HS01"
         CodigoVHEU1 = Date.Today.Date & "HS09-01"
         CodigoVHEU2 = Date.Today.Date & "HS09-02"

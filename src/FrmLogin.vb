@@ -50,6 +50,7 @@ Public Class FrmLogin
             Niveles()
             FrmAPPCC.Show()
             Me.Hide()
+            intentos = 0
         End If
         TxPassword.Text = ""
     End Sub

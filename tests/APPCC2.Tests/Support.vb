@@ -1,0 +1,59 @@
+' Shared steps of the tests: a fresh database and fresh forms for each test, the login, and the
+' answers to the message boxes and dialogs that the program opens (nobody is there to close them).
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Friend Module Support
+    Public Const AdminPassword As String = "admin"
+
+    ' What the message boxes said, in order, and the answers still to give (OK when none is left).
+    Public Messages As New List(Of String)
+    Public Answers As New Queue(Of DialogResult)
+    ' Names of the other modal forms that were closed through their accept button.
+    Public Dialogs As New List(Of String)
+    Private WithEvents Closer As Timer
+
+    Public ReadOnly Property Forms As APPCC2.My.MyProject.MyForms
+        Get
+            Return APPCC2.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' Closes every form, deletes the database (the program creates it again from its schema) and
+    ' works from the program's folder, where the previews look for the database.
+    Public Sub FreshStart()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        Dim folder = AppDomain.CurrentDomain.BaseDirectory
+        Environment.CurrentDirectory = folder
+        IO.File.Delete(IO.Path.Combine(folder, "APPCC.mdb"))
+        Messages.Clear()
+        Answers.Clear()
+        Dialogs.Clear()
+        If Closer Is Nothing Then
+            Closer = New Timer With {.Interval = 50}
+            Closer.Start()
+        End If
+    End Sub
+
+    ' Starts as the program does and logs in.
+    Public Sub Login(Optional password As String = AdminPassword)
+        FreshStart()
+        Forms.FrmLogin.Show()
+        Forms.FrmLogin.TxPassword.Text = password
+        Forms.FrmLogin.BtnAceptar.PerformClick()
+    End Sub
+
+    Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Modal OrElse f.IsDisposed OrElse f.DialogResult <> DialogResult.None Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+            Else
+                Dialogs.Add(f.Name)
+                If f.AcceptButton IsNot Nothing Then f.AcceptButton.PerformClick() Else f.Close()
+            End If
+        Next
+    End Sub
+End Module
