@@ -341,7 +341,6 @@ Partial Class FrmAsistencia
         '
         'Button1
         '
-        Me.Button1.Enabled = False
         Me.Button1.Location = New System.Drawing.Point(479, 172)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(210, 40)

@@ -72,9 +72,9 @@ Partial Public Class FrmConsulta
             ' time, while the report bounds keep only the date.
             FiltroEnlace = "(Fecha >= '" & Me.DTEx1.Value & "'"
             FiltroEnlace2 = " And Fecha <= '" & Me.DtEx2.Value & "')"
-            ' Mid keeps the first ten characters of the date's text form. That drops the time part
-            ' when the short date is ten characters long, as in 05/03/2024.
-            FiltroInformeEx = " (Fecha between #" & Mid(DTEx1.Value, 1, 10) & "# and #" & Mid(DtEx2.Value, 1, 10) & "#)" & FiltroExpositor & FiltroLugarE & FiltroDuracion & FiltroResponsable & FiltroTemasTra
+            ' Format writes each date month first without its time, as Jet reads dates inside
+            ' # marks. 5 March 2024 becomes #3/5/2024#.
+            FiltroInformeEx = " (Fecha between #" & Format(DTEx1.Value, "M\/d\/yyyy") & "# and #" & Format(DtEx2.Value, "M\/d\/yyyy") & "#)" & FiltroExpositor & FiltroLugarE & FiltroDuracion & FiltroResponsable & FiltroTemasTra
             BindingSource1.Filter = FiltroEnlace & FiltroEnlace2 & FiltroExpositor & FiltroLugarE & FiltroDuracion & FiltroResponsable & FiltroTemasTra
         End If
         LlenarTextoEx()
@@ -162,7 +162,7 @@ Partial Public Class FrmConsulta
 
             FiltroEnlace = "(Fecha >= '" & Me.DtCMS01.Value & "'"
             FiltroEnlace2 = " And Fecha <= '" & Me.DtCMS02.Value & "')"
-            FiltroInformeEx = " (Fecha between #" & Mid(DtCMS01.Value, 1, 10) & "# and #" & Mid(DtCMS02.Value, 1, 10) & "#)" & Codigo2 & Informe2 & Sat2
+            FiltroInformeEx = " (Fecha between #" & Format(DtCMS01.Value, "M\/d\/yyyy") & "# and #" & Format(DtCMS02.Value, "M\/d\/yyyy") & "#)" & Codigo2 & Informe2 & Sat2
             CMSBindingSource.Filter = FiltroEnlace & FiltroEnlace2 & Codigo2 & Informe2 & Sat2
         End If
         LlenarTextoMS()
@@ -258,7 +258,7 @@ Partial Public Class FrmConsulta
             End If
             FiltroEnlace = "(Fecha >= '" & Me.DtCon01.Value & "'"
             FiltroEnlace2 = " And Fecha <= '" & Me.DtCon02.Value & "')"
-            FiltroInformeEx = " (Fecha between #" & Mid(DtCon01.Value, 1, 10) & "# and #" & Mid(DtCon02.Value, 1, 10) & "#)" & Informe2 & Sat2 & Vis2
+            FiltroInformeEx = " (Fecha between #" & Format(DtCon01.Value, "M\/d\/yyyy") & "# and #" & Format(DtCon02.Value, "M\/d\/yyyy") & "#)" & Informe2 & Sat2 & Vis2
             ConsultaBindingSource.Filter = FiltroEnlace & FiltroEnlace2 & Informe2 & Sat2 & Vis2
         End If
         llenartextoCon()
@@ -407,6 +407,7 @@ Partial Public Class FrmConsulta
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        FiltroEx()
         LlenarTextoEx()
         If CodigoU = "" Then
             Exit Sub

@@ -103,9 +103,9 @@ Partial Public Class FrmConsulta
             'Cadena para filtrar entre fechas. Base de datos SqlServer
             B = "(Hora >= '" & DtQC1.Value & "'"
             Fil1 = " And Hora <= '" & DtQC2.Value & "')"
-            ' Mid keeps the first 10 characters of each date as text, so the time part is dropped
-            ' from this expression but not from the grid filter.
-            ModAPPCC.FiltroInformeEx = " (Hora between #" & Mid(DtQC1.Value, 1, 10) & "# and #" & Mid(DtQC2.Value, 1, 10) & "#)" & FilCli _
+            ' Format writes each date month first without its time, as Jet reads dates inside
+            ' # marks, so the time part is dropped from this expression but not from the grid filter.
+            ModAPPCC.FiltroInformeEx = " (Hora between #" & Format(DtQC1.Value, "M\/d\/yyyy") & "# and #" & Format(DtQC2.Value, "M\/d\/yyyy") & "#)" & FilCli _
             & FilOb & FilVi & FilMC
             BindingSource2.Filter = B & Fil1 & FilCli & FilOb & FilVi & FilMC
 
@@ -368,6 +368,7 @@ Partial Public Class FrmConsulta
     End Sub
 
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
+        FiltroCon()
         llenartextoCon()
         ' Opens the verification view only when ModAPPCC.CodigoU is non-empty after llenartextoCon
         ' runs.

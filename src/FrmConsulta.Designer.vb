@@ -457,7 +457,6 @@ Partial Class FrmConsulta
         '
         'Button27
         '
-        Me.Button27.Enabled = False
         Me.Button27.Location = New System.Drawing.Point(135, 238)
         Me.Button27.Name = "Button27"
         Me.Button27.Size = New System.Drawing.Size(202, 52)
@@ -881,7 +880,6 @@ Partial Class FrmConsulta
         '
         'Button4
         '
-        Me.Button4.Enabled = False
         Me.Button4.Location = New System.Drawing.Point(249, 272)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(210, 53)
@@ -2366,7 +2364,6 @@ Partial Class FrmConsulta
         '
         'Button17
         '
-        Me.Button17.Enabled = False
         Me.Button17.Location = New System.Drawing.Point(367, 10)
         Me.Button17.Name = "Button17"
         Me.Button17.Size = New System.Drawing.Size(129, 44)
@@ -2794,7 +2791,6 @@ Partial Class FrmConsulta
         '
         'Button10
         '
-        Me.Button10.Enabled = False
         Me.Button10.Location = New System.Drawing.Point(615, 278)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(243, 56)

@@ -119,7 +119,7 @@ Public Class FrmDatos
                 End If
             End If
 
-            'Cerrar FrmHS19 (Sistemas calibración)
+            'Cerrar FrmHS19 (Condiciones sanitarias de transporte)
             If Cod = "HS19" Then
                 FrmHS19.Enabled = True
                 FrmHS19.Focus()

@@ -10,7 +10,7 @@ Public Class FrmVistaCon
         Dim Consulta As String = "Select * from Consulta Where " + FiltroInformeEx
         Dim Comando As New OleDb.OleDbDataAdapter(Consulta, "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=APPCC.mdb;Persist Security Info=False;JET OLEDB:DATABASE password=YOUR_DB_PASSWORD")
         Comando.Fill(APPCCDataSet1.Consulta)
-        Me.ReportViewer1.RefreshReport()
+        Me.ReportViewer2.RefreshReport()
         
     End Sub
 End Class
