@@ -10,8 +10,7 @@ Public Class FrmHS02
         Me.DatosTableAdapter.Fill(Me.APPCCDataSet.Datos)
         Me.HS02TableAdapter.Fill(Me.APPCCDataSet.HS02)
         Me.ControlTableAdapter.Fill(Me.APPCCDataSet.Control)
-        ' With Double as ValidatingType, ValidateText returns Nothing for text that does not
-        ' parse, which the Validating handler rejects.
+        ' The Validating handler rejects text that does not parse as a number.
         Me.MaskedTextBox1.ValidatingType = GetType(Double)
         LbResponsable.Text = ResponsableLogin
         LbFecha.Text = CStr(Date.Today.Date)
@@ -146,7 +145,7 @@ Public Class FrmHS02
     End Sub
 
     Private Sub MaskedTextBox1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MaskedTextBox1.Validating
-        If MaskedTextBox1.ValidateText Is Nothing Then
+        If Not IsNumeric(MaskedTextBox1.Text) Then
             MessageBox.Show("La lectura debe ser solo números", "HACCP - LanlaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
             e.Cancel = True
         End If

@@ -277,9 +277,9 @@ Public Class FrmHS08
         End If
     End Sub
     Private Sub MeFecha_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MeFecha.Validating
-        ' ValidateText returns Nothing when the text does not parse as ValidatingType (Date).
+        ' Text that does not parse as a date is refused (Mono's MaskedTextBox lacks ValidateText).
         ' Cancelling keeps the focus in the box.
-        If MeFecha.ValidateText Is Nothing Then
+        If Not IsDate(MeFecha.Text) Then
             MessageBox.Show("Fecha incorrecta", "HACCP - LanlaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
             e.Cancel = True
         End If

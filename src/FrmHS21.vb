@@ -20,9 +20,9 @@ Public Class FrmHS21
     End Sub
 
     Private Sub MeFecha_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MEFECHA.Validating
-        ' ValidateText returns Nothing when the text does not parse as a date; cancelling keeps
+        ' Text that does not parse as a date is refused (Mono's MaskedTextBox lacks ValidateText); cancelling keeps
         ' focus in the field.
-        If Me.MEFECHA.ValidateText() Is Nothing Then
+        If Not IsDate(Me.MEFECHA.Text) Then
             System.Windows.Forms.MessageBox.Show("Fecha incorrecta", "HACCP - LanlaLin", _
                                                  MessageBoxButtons.OK, _
                                                  MessageBoxIcon.Asterisk)
