@@ -95,17 +95,12 @@ Public Class FrmHS06
             ComboBox1.Enabled = False
 
             Dim i As Integer
+            BtnNuevo.Text = "&Nuevo Registro"
             For i = 0 To AppccDataSet.Control.Rows.Count - 1
                 If AppccDataSet.Control.Rows(i).Item("Codigo").ToString = CodigoU Then
                     BtnNuevo.Text = "&Modificar Registro"
-                Else
-                    BtnNuevo.Text = "&Nuevo Registro"
                 End If
             Next
-            ' With no control rows at all, the loop above never runs, so the caption is set here.
-            If AppccDataSet.Control.Rows.Count - 1 = -1 Then
-                BtnNuevo.Text = "&Nuevo Registro"
-            End If
 
             ' Fill clears each table before loading because ClearBeforeFill is set. This drops the
             ' unsaved rows and edits, which is how cancelling takes effect.
