@@ -46,8 +46,9 @@ Friend Module Support
 
     Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Modal OrElse f.IsDisposed OrElse f.DialogResult <> DialogResult.None Then Continue For
+            If Not f.Modal OrElse f.IsDisposed OrElse Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
+                If f.DialogResult <> DialogResult.None Then Continue For
                 Messages.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
             Else
