@@ -13,6 +13,12 @@ Partial Public Class FrmHS16
         DataGridView7.RowTemplate.Height = 80
         DataGridView8.RowTemplate.Height = 80
         DataGridView9.RowTemplate.Height = 80
+        ' The designer also marks each column ReadOnly. Windows ignores that while the grid is ReadOnly,
+        ' Mono keeps it, so Satisfactorio and NecesitaA are cleared to follow the grid's ReadOnly.
+        For Each g As DataGridView In New DataGridView() {DataGridView1, DataGridView2, DataGridView3, DataGridView4, DataGridView5, DataGridView6, DataGridView7, DataGridView8, DataGridView9}
+            g.Columns(2).ReadOnly = False
+            g.Columns(3).ReadOnly = False
+        Next
         Me.HS16TableAdapter.Fill(Me.APPCCDataSet.HS16)
         Me.ControlTableAdapter.Fill(Me.APPCCDataSet.Control)
 
@@ -79,8 +85,9 @@ Partial Public Class FrmHS16
         Next
     End Sub
 
-    Private Sub ComboBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged
-        ' Item index and tab index must stay in the same order, because item n selects tab n.
+    Private Sub ComboBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged, ComboBox1.SelectedIndexChanged
+        ' Item index and tab index must stay in the same order, because item n selects tab n. Mono
+        ' raises only SelectedIndexChanged when an item is picked.
         If ComboBox1.Text = ComboBox1.Items(0).ToString Then
             TabControl1.SelectedIndex = 0
         End If
