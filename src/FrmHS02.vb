@@ -77,9 +77,10 @@ Public Class FrmHS02
     End Sub
 
     Private Sub MaskedTextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MaskedTextBox1.TextChanged
-        ' Val reads "." as the decimal separator. Limits are inclusive: 0.3 and 0.5 are
+        ' Val reads only "." as the decimal separator, while the mask shows the culture's ("0,4"
+        ' under es-ES), so a comma is read as a point. Limits are inclusive: 0.3 and 0.5 are
         ' satisfactory, 0.2 or 0.6 are not.
-        If Val(MaskedTextBox1.Text) > 0.5 Or Val(MaskedTextBox1.Text) < 0.3 Then
+        If Val(Replace(MaskedTextBox1.Text, ",", ".")) > 0.5 Or Val(Replace(MaskedTextBox1.Text, ",", ".")) < 0.3 Then
             PictureBox1.BackgroundImage = My.Resources.malo
             satisfactoriovalue = False
         Else
@@ -162,7 +163,7 @@ Public Class FrmHS02
             Textbox1.Focus()
             ' Sets the flag from the current text, since TextChanged has not fired if the reading
             ' is left unchanged.
-            If Val(MaskedTextBox1.Text) > 0.5 Or Val(MaskedTextBox1.Text) < 0.3 Then
+            If Val(Replace(MaskedTextBox1.Text, ",", ".")) > 0.5 Or Val(Replace(MaskedTextBox1.Text, ",", ".")) < 0.3 Then
                 satisfactoriovalue = False
             Else
                 satisfactoriovalue = True
