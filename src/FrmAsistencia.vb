@@ -73,7 +73,7 @@ Public Class FrmAsistencia
     llenartexto()
   End Sub
  
-  Private Sub ComboBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged
+  Private Sub ComboBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
     Filtro()
   End Sub
 

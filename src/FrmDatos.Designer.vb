@@ -69,6 +69,7 @@ Partial Class FrmDatos
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AllowUserToDeleteRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
@@ -96,7 +97,6 @@ Partial Class FrmDatos
         Me.NDataGridViewTextBoxColumn.DataPropertyName = "N"
         Me.NDataGridViewTextBoxColumn.HeaderText = "Nombre"
         Me.NDataGridViewTextBoxColumn.Name = "NDataGridViewTextBoxColumn"
-        Me.NDataGridViewTextBoxColumn.ReadOnly = True
         '
         'TDataGridViewTextBoxColumn
         '

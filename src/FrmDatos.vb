@@ -9,6 +9,8 @@ Public Class FrmDatos
         ' Fill loads every category. Only this filter limits the grid to the rows whose T equals
         ' CodDatos.
         BindingSource.Filter = "T=" & "'" & ModAPPCC.CodDatos & "'" 'codigo SNCB
+        ' New rows start in this category, so the filter keeps them in view while they are typed.
+        APPCCDataSet.Datos.Columns("T").DefaultValue = ModAPPCC.CodDatos
 
         DataGridView1.DefaultCellStyle.BackColor = Color.White
         DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.AliceBlue
@@ -27,6 +29,8 @@ Public Class FrmDatos
         If Button1.Text = "&Nuevo o Modificar" Then
             Button1.Text = "&Guardar"
             DataGridView1.ReadOnly = False
+            ' The new-row line is offered only while editing: Mono's grid keeps adding rows through it.
+            DataGridView1.AllowUserToAddRows = True
             DataGridView1.Focus()
             ' Clearing the box fires TextChanged, which resets the filter to this category with
             ' any name.
@@ -38,6 +42,8 @@ Public Class FrmDatos
 
             TextBox1.Enabled = True
             DataGridView1.ReadOnly = True
+            BindingSource.EndEdit()
+            DataGridView1.AllowUserToAddRows = False
 
             Button1.Text = "&Nuevo o Modificar"
 
@@ -227,6 +233,7 @@ Public Class FrmDatos
             DatosTableAdapter.Fill(APPCCDataSet.Datos)
 
             DataGridView1.ReadOnly = True
+            DataGridView1.AllowUserToAddRows = False
 
             TextBox1.Enabled = True
 

@@ -216,6 +216,7 @@ Public Class FrmHS08
             If BtnModAsis.Text = "&Modificar Asistencia" Then
                 EnableFalse(True, False)
                 DgHS08.Enabled = True
+                APPCCDataSet.HS08.Columns("Codigo").DefaultValue = CodigoA
                 BtnModAsis.Text = "&Guardar Asistencia"
                 BtnSalir.Text = "&Cancelar"
             Else
