@@ -62,6 +62,7 @@ Public Class FrmViControlPlagas
             NuevoControl()
             BtnVisar.Text = "&Modificar Visado"
             FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+            FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
         ElseIf BtnVisar.Text = "&Modificar Visado" Then
             BtnCancelar.Text = "&Cancelar"
             TxMeCo.Enabled = True

@@ -63,6 +63,7 @@ Public Class FrmViHEU
             BtnVisar.Text = "&Modificar Visado"
             'METODOS PARA GUARDAR VISADO---------------------
             FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+            FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
         ElseIf BtnVisar.Text = "&Modificar Visado" Then
             BtnCancelar.Text = "&Cancelar"
             TxMeCo.Enabled = True

@@ -7,9 +7,10 @@ Public Class FrmViHS02
     End Sub
 
     Private Sub MaskedTextBox2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MaskedTextBox2.TextChanged
-        ' Both limits count as satisfactory. Val reads "0.4" as 0.4 (good) and "0.6" as 0.6 (out
-        ' of range); blank text gives 0 and is flagged.
-        If ((Val(MaskedTextBox2.Text) > 0.5) Or (Val(MaskedTextBox2.Text) < 0.3)) Then
+        ' Both limits count as satisfactory. The mask shows the culture's decimal sign ("0,4" under
+        ' es-ES), which Val reads only as a point: "0,4" is 0.4 (good) and "0,6" is 0.6 (out of
+        ' range); blank text gives 0 and is flagged.
+        If ((Val(Replace(MaskedTextBox2.Text, ",", ".")) > 0.5) Or (Val(Replace(MaskedTextBox2.Text, ",", ".")) < 0.3)) Then
             PictureBox2.BackgroundImage = My.Resources.malo
             satisfactoriovalue = False
         Else
@@ -39,7 +40,7 @@ Public Class FrmViHS02
             BtnVisar.Text = "&Modificar Visado"
         End If
         CodigoU = FrmAPPCC.DgConsulta.CurrentRow.Cells(8).Value
-        If ((Val(MaskedTextBox1.Text) > 0.5) Or (Val(MaskedTextBox1.Text) < 0.3)) Then
+        If ((Val(Replace(MaskedTextBox1.Text, ",", ".")) > 0.5) Or (Val(Replace(MaskedTextBox1.Text, ",", ".")) < 0.3)) Then
             PictureBox1.BackgroundImage = My.Resources.malo
         Else
             PictureBox1.BackgroundImage = My.Resources.Bueno
@@ -94,7 +95,7 @@ Public Class FrmViHS02
             MaskedTextBox2.Focus()
             ' Recomputed here so the save check reflects the current text even if TextChanged
             ' never fired for it.
-            If ((Val(MaskedTextBox2.Text) > 0.5) Or (Val(MaskedTextBox2.Text) < 0.3)) Then
+            If ((Val(Replace(MaskedTextBox2.Text, ",", ".")) > 0.5) Or (Val(Replace(MaskedTextBox2.Text, ",", ".")) < 0.3)) Then
                 satisfactoriovalue = False
             Else
                 satisfactoriovalue = True
@@ -130,6 +131,7 @@ Public Class FrmViHS02
                 BtnVisar.Text = "&Modificar Visado"
                 ' Reloads the parent grid so it shows the new sign-off.
                 FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+                FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
             End If
         ElseIf BtnVisar.Text = "&Modificar Visado" Then
             MaskedTextBox2.Enabled = True

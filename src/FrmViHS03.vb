@@ -70,6 +70,7 @@ Public Class FrmViHS03
                 BtnVisar.Text = "&Modificar Visado"
                 ' Refills the main list so its cells show the new sign-off and measure.
                 FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)  'Actualiza el origen de datos
+                FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
             End If
         ElseIf BtnVisar.Text = "&Modificar Visado" Then
             BtnCancelar.Text = "&Cancelar"

@@ -50,6 +50,7 @@ Public Class FrmViHS04
 
                 ' Refreshing the main grid lets Cells(4) and Cells(7) reflect the new sign-off.
                 FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+                FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
             End If
         ElseIf BtnVisar.Text = "&Modificar Visado" Then
             BtnCancelar.Text = "&Cancelar"

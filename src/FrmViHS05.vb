@@ -39,6 +39,7 @@ Public Class FrmViHS05
                 BtnVisar.Text = "&Modificar Visado"
                 ' Reloads the parent list so the new sign-off shows there.
                 FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+                FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
             End If
 
         ElseIf BtnVisar.Text = "&Modificar Visado" Then

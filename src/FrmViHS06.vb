@@ -38,6 +38,7 @@ Public Class FrmViHS06
                 BtnVisar.Text = "&Modificar Visado"
                 ' Refills the main form's Consulta table so its grid shows the new endorsement.
                 FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+                FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
 
             End If
         ElseIf BtnVisar.Text = "&Modificar Visado" Then

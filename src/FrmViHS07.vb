@@ -89,6 +89,7 @@ Public Class FrmViHS07
                 BtnVisar.Text = "&Modificar Visado"
                 ' The main form's query is reloaded so its grid shows the new approval.
                 FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+                FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
             End If
 
         ElseIf BtnVisar.Text = "&Modificar Visado" Then

@@ -13,6 +13,8 @@ Public Class FrmViHS10
         If Mid(CodigoU, 16, 1) = "1" Then Me.Label2.Text = "Mañana Panadería"
         If Mid(CodigoU, 16, 1) = "2" Then Me.Label2.Text = "Tarde Panadería"
         If Mid(CodigoU, 16, 1) = "3" Then Me.Label2.Text = "Mañana Pastelería"
+        '=== ACTUALIZA COMPROBACIONES ===
+        Me.BindingSource.Filter = "codigo ='" & FrmAPPCC.DgConsulta.CurrentRow.Cells(8).Value & "'"
         '=== PINTA ZONAS NO SATISFACTORIAS ===
         For I = 0 To Me.DgControlPlagas.Rows.Count - 1
             If Me.DgControlPlagas.Rows(I).Cells("SatisfactorioDataGridViewCheckBoxColumn").Value = False Then
@@ -25,8 +27,6 @@ Public Class FrmViHS10
             Me.TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
             Me.BtnVisar.Text = "&Modificar Visado"
         End If
-        '=== ACTUALIZA COMPROBACIONES ===
-        Me.BindingSource.Filter = "codigo ='" & FrmAPPCC.DgConsulta.CurrentRow.Cells(8).Value & "'"
     End Sub
 
     Private Sub BtnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancelar.Click
@@ -80,6 +80,7 @@ Public Class FrmViHS10
                 Me.BtnVisar.Text = "&Modificar Visado"
                 '=== REFRESCA DATAGRIF CONTROL ===
                 FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+                FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
             End If
         ElseIf Me.BtnVisar.Text = "&Modificar Visado" Then
             Me.BtnCancelar.Text = "&Cancelar"

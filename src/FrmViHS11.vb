@@ -17,6 +17,7 @@ Public Class FrmViHS11
             Me.Label2.Text = "Mañana Pastelería"
         End If
 
+        Me.BindingSource.Filter = "codigo ='" & FrmAPPCC.DgConsulta.CurrentRow.Cells(8).Value & "'"
         For i = 0 To DgControlPlagas.Rows.Count - 1
             If DgControlPlagas.Rows(i).Cells("SatisfactorioDataGridViewCheckBoxColumn").Value = False Then
                 DgControlPlagas.Rows(i).DefaultCellStyle.BackColor = Color.Aquamarine
@@ -26,7 +27,6 @@ Public Class FrmViHS11
             TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
             BtnVisar.Text = "&Modificar Visado"
         End If
-        Me.BindingSource.Filter = "codigo ='" & FrmAPPCC.DgConsulta.CurrentRow.Cells(8).Value & "'"
     End Sub
 
     Private Sub BtnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancelar.Click
@@ -81,6 +81,7 @@ Public Class FrmViHS11
                 ' Refilling the main form's consultation table lets its grid show the new
                 ' sign-off.
                 FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+                FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
             End If
         ElseIf BtnVisar.Text = "&Modificar Visado" Then
             BtnCancelar.Text = "&Cancelar"

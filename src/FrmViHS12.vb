@@ -13,6 +13,8 @@ Public Class FrmViHS12
         If Mid(CodigoU, 16, 1) = "2" Then Me.Label2.Text = "Tarde Panadería"
         If Mid(CodigoU, 16, 1) = "3" Then Me.Label2.Text = "Mañana Pastelería"
 
+        ' Shows only the items whose codigo equals the selected record's code.
+        Me.BindingSource.Filter = "codigo ='" & FrmAPPCC.DgConsulta.CurrentRow.Cells.Item(8).Value & "'"
         '============================================================
         'Pinta las celdas de color aguamarina si no fueron Satisfactorio
         '============================================================
@@ -26,9 +28,6 @@ Public Class FrmViHS12
             Me.TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells.Item(7).Value.ToString
             Me.BtnVisar.Text = "&Modificar Visado"
         End If
-
-        ' Shows only the items whose codigo equals the selected record's code.
-        Me.BindingSource.Filter = "codigo ='" & FrmAPPCC.DgConsulta.CurrentRow.Cells.Item(8).Value & "'"
 
     End Sub
 
@@ -102,6 +101,7 @@ Public Class FrmViHS12
 
             ' Reloads the main form's query so its grid shows the new approval.
             FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+            FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
 
         ElseIf Me.BtnVisar.Text = "&Modificar Visado" Then
 

@@ -9,6 +9,7 @@ Public Class FrmViHS13
         If Mid(CodigoU, 16, 1) = "2" Then Label2.Text = "Tarde Panadería"
         If Mid(CodigoU, 16, 1) = "3" Then Label2.Text = "Mañana Pastelería"
 
+        BindingSource.Filter = "codigo ='" & FrmAPPCC.DgConsulta.CurrentRow.Cells(8).Value & "'"
         For i As Integer = 0 To DgControlPlagas.Rows.Count - 1
             If DgControlPlagas.Rows(i).Cells("SatisfactorioDataGridViewCheckBoxColumn").Value = False Then
                 DgControlPlagas.Rows(i).DefaultCellStyle.BackColor = Color.Aquamarine
@@ -20,8 +21,6 @@ Public Class FrmViHS13
             TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString()
             BtnVisar.Text = "&Modificar Visado"
         End If
-
-        BindingSource.Filter = "codigo ='" & FrmAPPCC.DgConsulta.CurrentRow.Cells(8).Value & "'"
 
     End Sub
 
@@ -89,6 +88,7 @@ Public Class FrmViHS13
                     BtnVisar.Text = "&Modificar Visado"
                     ' Reloads the main list so its cells 4 and 7 show the new sign-off.
                     FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+                    FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
                 End If
             Else
                 If BtnVisar.Text = "&Modificar Visado" Then

@@ -14,6 +14,7 @@ Public Class FrmViHS14
         If Mid(CodigoU, 16, 1) = "3" Then
             Label2.Text = "Mañana Pastelería"
         End If
+        BindingSource.Filter = "codigo ='" & FrmAPPCC.DgConsulta.CurrentRow.Cells(8).Value & "'"
         For i As Int32 = 0 To DgControlPlagas.Rows.Count - 1
             If DgControlPlagas.Rows(i).Cells("SatisfactorioDataGridViewCheckBoxColumn").Value = False Then
                 DgControlPlagas.Rows(i).DefaultCellStyle.BackColor = Color.Aquamarine
@@ -24,7 +25,6 @@ Public Class FrmViHS14
             TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
             BtnVisar.Text = "&Modificar Visado"
         End If
-        BindingSource.Filter = "codigo ='" & FrmAPPCC.DgConsulta.CurrentRow.Cells(8).Value & "'"
     End Sub
 
     Private Sub BtnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancelar.Click
@@ -79,6 +79,7 @@ Public Class FrmViHS14
                 BtnVisar.Text = "&Modificar Visado"
                 ' Reload the main form's query so its grid shows the new approval.
                 FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+                FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
             End If
         ElseIf BtnVisar.Text = "&Modificar Visado" Then
             BtnCancelar.Text = "&Cancelar"

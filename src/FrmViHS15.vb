@@ -16,6 +16,7 @@ Public Class FrmViHS15
         If Mid(CodigoU, 16, 1) = "3" Then
             Label2.Text = "Mañana Pastelería"
         End If
+        BindingSource.Filter = "codigo ='" & FrmAPPCC.DgConsulta.CurrentRow.Cells(8).Value & "'"
         For c = 0 To Me.DgControlPlagas.Rows.Count - 1
             If Me.DgControlPlagas.Rows(c).Cells("SatisfactorioDataGridViewCheckBoxColumn").Value = False Then
                 DgControlPlagas.Rows(c).DefaultCellStyle.BackColor = Color.Aquamarine
@@ -28,7 +29,6 @@ Public Class FrmViHS15
             TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
             BtnVisar.Text = "&Modificar Visado"
         End If
-        BindingSource.Filter = "codigo ='" & FrmAPPCC.DgConsulta.CurrentRow.Cells(8).Value & "'"
     End Sub
 
     Private Sub BtnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancelar.Click
@@ -84,6 +84,7 @@ Public Class FrmViHS15
                 NuevoControl()
                 BtnVisar.Text = "&Modificar Visado"
                 FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+                FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
             End If
         ElseIf BtnVisar.Text = "&Modificar Visado" Then
             BtnCancelar.Text = "&Cancelar"

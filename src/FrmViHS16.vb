@@ -159,6 +159,9 @@ Public Class FrmViHS16
             BtnVisar.Text = "&Visar o Modificar visado"
             DataGridView1.Enabled = True
             TxMeCo.ReadOnly = True
+            ' Ends the grid's edit of the shown row, which would otherwise keep the measure below
+            ' from being saved.
+            BindingSource1.EndEdit()
             ' Item(5) is a DataTable column index, not the grid's Cells(4), because the table's
             ' column order differs from the grid's.
             For i As Integer = 0 To APPCCDataSet.HS16.Rows.Count - 1

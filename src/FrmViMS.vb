@@ -542,6 +542,7 @@ Public Class FrmViMS
                 ' corrective action. BtnCancelar_Click later reads cells 4 and 7 back from that
                 ' grid.
                 FrmAPPCC.ConsultaTableAdapter.Fill(FrmAPPCC.AppccDataSet.Consulta)
+                FrmAPPCC.ConsultaBindingSource.Position = FrmAPPCC.ConsultaBindingSource.Find("Control_Codigo", CodigoU)
             End If
         ElseIf BtnVisar.Text = "&Modificar Visado" Then
             ' Reopens an approved record for editing. Saving goes through the same "&Guardar"
