@@ -15,22 +15,6 @@ Public Class DataTests
         Forms.FrmControlPlagas.DgControlPlagas.Rows(0).Cells(3).Value = True
     End Sub
 
-    ' On the open FrmDatos: Nuevo o Modificar, a name typed into a row of the grid (its new row when none is
-    ' given), Guardar, Cerrar.
-    Private Sub TypeInDatos(name As String, Optional row As Integer = -1)
-        Dim f = Forms.FrmDatos
-        Dim grid = f.DataGridView1
-        f.Button1.PerformClick()
-        Dim cell = grid.Rows(If(row < 0, grid.NewRowIndex, row)).Cells(1)
-        Assert.False(cell.ReadOnly)
-        grid.CurrentCell = cell
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = name
-        grid.EndEdit()
-        f.Button1.PerformClick()
-        f.Button2.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub E01_APestNeedsAnObservationAndTheSheetJoinsTheList()
         Login()
@@ -89,7 +73,7 @@ Public Class DataTests
         Assert.Equal({"El registro se guardara como satisfactorio", "Seleccione un punto de muestra"}, Messages)
         Assert.Empty(ListRows("HS - AP - 02"))
         f.Button1.PerformClick()
-        TypeInDatos("Grifo de la planta")
+        TypeInList("Grifo de la planta")
         Assert.True(f.Enabled)
         Assert.Equal("Grifo de la planta", f.Textbox1.Text)
         f.BtnNuevo.PerformClick()
@@ -111,12 +95,12 @@ Public Class DataTests
         Dim f = Forms.FrmHS20
         f.BtnNuevo.PerformClick()
         f.Button1.PerformClick()
-        TypeInDatos("Pan de molde")
+        TypeInList("Pan de molde")
         f.Button1.PerformClick()
-        TypeInDatos("Pan integral", 0)
+        TypeInList("Pan integral", 0)
         Assert.Equal({"Pan integral"}, f.ComboBox1.Items.Cast(Of String)())
         f.Button1.PerformClick()
-        TypeInDatos("", 0)
+        TypeInList("", 0)
         Assert.Equal({""}, f.ComboBox1.Items.Cast(Of String)())
     End Sub
 End Class

@@ -86,19 +86,6 @@ Public Class MaintenanceTests
         Assert.Equal({"10:00", "Falta aceite"}, {ms("Hora"), ms("Observación")})
     End Sub
 
-    ' Types a new name into the empty last row of a list of FrmDatos, saves it and closes the list.
-    Private Sub AddToList(name As String)
-        Dim d = Forms.FrmDatos
-        d.Button1.PerformClick()
-        Dim grid = d.DataGridView1
-        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(1)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = name
-        grid.EndEdit()
-        d.Button1.PerformClick()
-        d.Button2.PerformClick()
-    End Sub
-
     ' Opens the calibration form from the hub, starts a new record and adds an instrument and a
     ' company through its two "Buscar" lists.
     Private Function NewCalibration() As FrmCalib
@@ -109,9 +96,9 @@ Public Class MaintenanceTests
         Dim f = Forms.FrmCalib
         f.BtnNuevo.PerformClick()
         f.Button1.PerformClick()
-        AddToList("Termómetro digital de horno")
+        TypeInList("Termómetro digital de horno")
         f.Button2.PerformClick()
-        AddToList("Metrología SAC")
+        TypeInList("Metrología SAC")
         Return f
     End Function
 

@@ -101,17 +101,6 @@ Public Class RecordsTests
         Assert.True(q.Enabled)
     End Sub
 
-    ' In the list window (FrmDatos): "Nuevo o Modificar", types a name into the given row (the new
-    ' row when Nothing) and saves.
-    Private Sub EditList(row As Integer?, name As String)
-        Dim d = Forms.FrmDatos
-        d.Button1.PerformClick()
-        Dim grid = d.DataGridView1
-        grid.CurrentCell = grid.Rows(If(row, grid.NewRowIndex)).Cells(1)
-        TypeInto(grid, 1, name)
-        d.Button1.PerformClick()
-    End Sub
-
     Private Function Names() As String()
         Return Forms.FrmDatos.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value.ToString).ToArray()
     End Function
@@ -127,7 +116,7 @@ Public Class RecordsTests
         For Each point In {"Grifo de cocina", "Tanque elevado"}
             h.Button1.PerformClick()
             Assert.False(h.Enabled)
-            EditList(Nothing, point)
+            TypeInList(point, cerrar:=False)
             Forms.FrmDatos.Button2.PerformClick()
             Assert.Contains(point, h.Textbox1.Items.Cast(Of String))
         Next
@@ -137,8 +126,8 @@ Public Class RecordsTests
         d.TextBox1.Text = "TANQUE"
         Assert.Equal({"Tanque elevado"}, Names())
         d.TextBox1.Text = ""
-        EditList(0, "Grifo del lavadero")
-        EditList(1, " ")
+        TypeInList("Grifo del lavadero", 0, False)
+        TypeInList(" ", 1, False)
         Assert.Equal({"Grifo del lavadero"}, Names())
         Assert.Equal(1, d.APPCCDataSet.Datos.Rows.Count)
         d.Button2.PerformClick()
@@ -153,17 +142,11 @@ Public Class RecordsTests
         Dim t = Forms.FrmHS20
         t.BtnNuevo.PerformClick()
         t.Button2.PerformClick()
-        EditList(Nothing, "Transportes Lima")
+        TypeInList("Transportes Lima", cerrar:=False)
         Assert.Equal({"Transportes Lima"}, Names())
         Forms.FrmDatos.Button2.PerformClick()
         Assert.Equal("Transportes Lima", t.ComboBox2.Text)
         Assert.Empty(Messages)
-    End Sub
-
-    ' Adds a name through the list that a "Buscar" button opened, and closes the list.
-    Private Sub AddToList(name As String)
-        EditList(Nothing, name)
-        Forms.FrmDatos.Button2.PerformClick()
     End Sub
 
     ' Clicks a row of a query grid.
@@ -182,9 +165,9 @@ Public Class RecordsTests
         Dim d = Forms.FrmHS20
         d.BtnNuevo.PerformClick()
         d.Button1.PerformClick()
-        AddToList("Pan de molde")
+        TypeInList("Pan de molde")
         d.Button2.PerformClick()
-        AddToList("Transportes Lima")
+        TypeInList("Transportes Lima")
         For Each cantidad In {"120", "80"}
             If d.BtnNuevo.Text = "&Nuevo Registro" Then d.BtnNuevo.PerformClick()
             d.TextBox1.Text = cantidad
@@ -215,11 +198,11 @@ Public Class RecordsTests
         Dim c = Forms.FrmCalib
         c.BtnNuevo.PerformClick()
         c.Button2.PerformClick()
-        AddToList("Metrología SAC")
+        TypeInList("Metrología SAC")
         For Each equipo In {"Balanza de 50 Kg", "Termómetro de horno"}
             If c.BtnNuevo.Text = "&Nuevo Registro" Then c.BtnNuevo.PerformClick()
             c.Button1.PerformClick()
-            AddToList(equipo)
+            TypeInList(equipo)
             c.ComboBox1.Text = equipo
             c.TextBox1.Text = "09:00"
             c.TextBox3.Text = "Patrón " & equipo

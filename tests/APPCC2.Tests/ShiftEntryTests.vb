@@ -32,20 +32,6 @@ Public Class ShiftEntryTests
         grid.Rows(row).Cells(column).Value = value
     End Sub
 
-    ' On FrmDatos (opened by a "&Buscar"): Nuevo o Modificar, a name typed into the new row, Guardar, Cerrar.
-    Private Sub AddToList(name As String)
-        Dim d = Forms.FrmDatos
-        d.Button1.PerformClick()
-        Dim grid = d.DataGridView1
-        Assert.False(grid.Rows(grid.NewRowIndex).Cells(1).ReadOnly)
-        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(1)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = name
-        grid.EndEdit()
-        d.Button1.PerformClick()
-        d.Button2.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub E10_E15_AShiftCleaningNeedsDisinfectantAndObservationsAndJoinsTheList()
         Dim hub = OpenHub()
@@ -143,10 +129,10 @@ Public Class ShiftEntryTests
         f.BtnNuevo.PerformClick()
         f.BtnNuevo.PerformClick()
         f.Button1.PerformClick()
-        AddToList("Pan de molde")
+        TypeInList("Pan de molde")
         f.BtnNuevo.PerformClick()
         f.Button2.PerformClick()
-        AddToList("Transportes Sur")
+        TypeInList("Transportes Sur")
         f.BtnNuevo.PerformClick()
         Assert.Equal({"Seleccione un Producto", "Seleccione un Transportista", "La cantidad debe ser mayor a cero"}, Messages)
         Assert.Empty(Stored().HS20.Rows)

@@ -44,6 +44,22 @@ Friend Module Support
         Forms.FrmLogin.BtnAceptar.PerformClick()
     End Sub
 
+    ' On the list that a "&Buscar" button opened (FrmDatos): "&Nuevo o Modificar", the name typed into a
+    ' row (the new row when none is given), "&Guardar", and "&Cerrar" unless the list is to stay open.
+    Public Sub TypeInList(name As String, Optional row As Integer = -1, Optional cerrar As Boolean = True)
+        Dim d = Forms.FrmDatos
+        Dim grid = d.DataGridView1
+        d.Button1.PerformClick()
+        Dim cell = grid.Rows(If(row < 0, grid.NewRowIndex, row)).Cells(1)
+        Assert.False(cell.ReadOnly)
+        grid.CurrentCell = cell
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = name
+        grid.EndEdit()
+        d.Button1.PerformClick()
+        If cerrar Then d.Button2.PerformClick()
+    End Sub
+
     Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse f.IsDisposed OrElse Not f.Visible Then Continue For

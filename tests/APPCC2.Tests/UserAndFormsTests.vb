@@ -31,20 +31,6 @@ Public Class UserAndFormsTests
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells(1).Value = responsable).Cells(1)
     End Sub
 
-    ' Types a new name into the empty last row of FrmDatos, saves it and closes the list.
-    Private Sub AddToList(name As String)
-        Dim d = Forms.FrmDatos
-        d.Button1.PerformClick()
-        Dim grid = d.DataGridView1
-        Assert.False(grid.Rows(grid.NewRowIndex).Cells(1).ReadOnly)
-        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(1)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = name
-        grid.EndEdit()
-        d.Button1.PerformClick()
-        d.Button2.PerformClick()
-    End Sub
-
     ' Clicks a row of a grid.
     Private Sub ClickRow(row As DataGridViewRow)
         row.DataGridView.CurrentCell = row.Cells(1)
@@ -153,7 +139,7 @@ Public Class UserAndFormsTests
         f.Button1.PerformClick()
         Assert.Equal("Transportistas", Forms.FrmDatos.Text)
         Assert.False(f.Enabled)
-        AddToList("Transportes Lima")
+        TypeInList("Transportes Lima")
         Assert.True(f.Enabled)
         Assert.Equal("Transportes Lima", f.ComboBox1.Text)
         f.CheckBox1.Checked = True
