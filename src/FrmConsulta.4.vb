@@ -68,9 +68,9 @@ Partial Public Class FrmConsulta
             FiltroResponsable = " And (Responsable like '%" & Replace(TxRes1.Text, "'", "''") & "%')"
             FiltroTemasTra = " And (TemasTra like '%" & Replace(TxTT1.Text, "'", "''") & "%')"
 
-            ' Value is joined as text with its time of day, so the grid bounds carry the picker's
-            ' time, while the report bounds keep only the date.
-            FiltroEnlace = "(Fecha >= '" & Me.DTEx1.Value & "'"
+            ' The lower bound is the picker's date alone, as records are dated at midnight; the
+            ' report bounds keep only the date too.
+            FiltroEnlace = "(Fecha >= '" & Me.DTEx1.Value.Date & "'"
             FiltroEnlace2 = " And Fecha <= '" & Me.DtEx2.Value & "')"
             ' Format writes each date month first without its time, as Jet reads dates inside
             ' # marks. 5 March 2024 becomes #3/5/2024#.
@@ -160,7 +160,7 @@ Partial Public Class FrmConsulta
                 Sat2 = " And (Satisfactorio = false)"
             End If
 
-            FiltroEnlace = "(Fecha >= '" & Me.DtCMS01.Value & "'"
+            FiltroEnlace = "(Fecha >= '" & Me.DtCMS01.Value.Date & "'"
             FiltroEnlace2 = " And Fecha <= '" & Me.DtCMS02.Value & "')"
             FiltroInformeEx = " (Fecha between #" & Format(DtCMS01.Value, "M\/d\/yyyy") & "# and #" & Format(DtCMS02.Value, "M\/d\/yyyy") & "#)" & Codigo2 & Informe2 & Sat2
             CMSBindingSource.Filter = FiltroEnlace & FiltroEnlace2 & Codigo2 & Informe2 & Sat2
@@ -256,7 +256,7 @@ Partial Public Class FrmConsulta
             ElseIf ComboBox9.SelectedIndex = 2 Then
                 Vis2 = " And (Visado = false)"
             End If
-            FiltroEnlace = "(Fecha >= '" & Me.DtCon01.Value & "'"
+            FiltroEnlace = "(Fecha >= '" & Me.DtCon01.Value.Date & "'"
             FiltroEnlace2 = " And Fecha <= '" & Me.DtCon02.Value & "')"
             FiltroInformeEx = " (Fecha between #" & Format(DtCon01.Value, "M\/d\/yyyy") & "# and #" & Format(DtCon02.Value, "M\/d\/yyyy") & "#)" & Informe2 & Sat2 & Vis2
             ConsultaBindingSource.Filter = FiltroEnlace & FiltroEnlace2 & Informe2 & Sat2 & Vis2

@@ -101,10 +101,10 @@ Partial Public Class FrmConsulta
             End If
 
             'Cadena para filtrar entre fechas. Base de datos SqlServer
-            B = "(Hora >= '" & DtQC1.Value & "'"
+            B = "(Hora >= '" & DtQC1.Value.Date & "'"
             Fil1 = " And Hora <= '" & DtQC2.Value & "')"
             ' Format writes each date month first without its time, as Jet reads dates inside
-            ' # marks, so the time part is dropped from this expression but not from the grid filter.
+            ' # marks, so the time part is dropped from this expression as from the grid's lower bound.
             ModAPPCC.FiltroInformeEx = " (Hora between #" & Format(DtQC1.Value, "M\/d\/yyyy") & "# and #" & Format(DtQC2.Value, "M\/d\/yyyy") & "#)" & FilCli _
             & FilOb & FilVi & FilMC
             BindingSource2.Filter = B & Fil1 & FilCli & FilOb & FilVi & FilMC

@@ -408,6 +408,8 @@ Partial Public Class FrmHS16
                 ' Blank or space-only text counts as no observation. For example, three failed
                 ' rows with one left blank give ob1 = 0 and FV1 = 2, and the blank row turns
                 ' yellow.
+                ' Each row is coloured through a style of its own (Mono's rows share their template's).
+                Me.DataGridView1.Rows(n).DefaultCellStyle = New DataGridViewCellStyle(Me.DataGridView1.Rows(n).DefaultCellStyle)
                 If Trim(Me.DataGridView1.Rows(n).Cells(3).Value).ToString = "" Then
                     ob1 = 0
                     Me.DataGridView1.Rows(n).DefaultCellStyle.BackColor = Color.Yellow
@@ -428,6 +430,7 @@ Partial Public Class FrmHS16
                 If Me.DataGridView2.Rows(n).Cells(3).Value Is DBNull.Value Then
                     Me.DataGridView2.Rows(n).Cells(3).Value = ""
                 End If
+                Me.DataGridView2.Rows(n).DefaultCellStyle = New DataGridViewCellStyle(Me.DataGridView2.Rows(n).DefaultCellStyle)
                 If Trim(Me.DataGridView2.Rows(n).Cells(3).Value).ToString = "" Then
                     ob2 = 0
                     Me.DataGridView2.Rows(n).DefaultCellStyle.BackColor = Color.Yellow
@@ -449,6 +452,7 @@ Partial Public Class FrmHS16
                 If Me.DataGridView3.Rows(n).Cells(3).Value Is DBNull.Value Then
                     Me.DataGridView3.Rows(n).Cells(3).Value = ""
                 End If
+                Me.DataGridView3.Rows(n).DefaultCellStyle = New DataGridViewCellStyle(Me.DataGridView3.Rows(n).DefaultCellStyle)
                 If Trim(Me.DataGridView3.Rows(n).Cells(3).Value).ToString = "" Then
                     ob3 = 0
                     Me.DataGridView3.Rows(n).DefaultCellStyle.BackColor = Color.Yellow
@@ -468,6 +472,7 @@ Partial Public Class FrmHS16
                 If Me.DataGridView4.Rows(n).Cells(3).Value Is DBNull.Value Then
                     Me.DataGridView4.Rows(n).Cells(3).Value = ""
                 End If
+                Me.DataGridView4.Rows(n).DefaultCellStyle = New DataGridViewCellStyle(Me.DataGridView4.Rows(n).DefaultCellStyle)
                 If Trim(Me.DataGridView4.Rows(n).Cells(3).Value).ToString = "" Then
                     ob4 = 0
                     Me.DataGridView4.Rows(n).DefaultCellStyle.BackColor = Color.Yellow
@@ -487,6 +492,7 @@ Partial Public Class FrmHS16
                 If Me.DataGridView5.Rows(n).Cells(3).Value Is DBNull.Value Then
                     Me.DataGridView5.Rows(n).Cells(3).Value = ""
                 End If
+                Me.DataGridView5.Rows(n).DefaultCellStyle = New DataGridViewCellStyle(Me.DataGridView5.Rows(n).DefaultCellStyle)
                 If Trim(Me.DataGridView5.Rows(n).Cells(3).Value).ToString = "" Then
                     ob5 = 0
                     Me.DataGridView5.Rows(n).DefaultCellStyle.BackColor = Color.Yellow
@@ -505,6 +511,7 @@ Partial Public Class FrmHS16
                 If Me.DataGridView6.Rows(n).Cells(3).Value Is DBNull.Value Then
                     Me.DataGridView6.Rows(n).Cells(3).Value = ""
                 End If
+                Me.DataGridView6.Rows(n).DefaultCellStyle = New DataGridViewCellStyle(Me.DataGridView6.Rows(n).DefaultCellStyle)
                 If Trim(Me.DataGridView6.Rows(n).Cells(3).Value).ToString = "" Then
                     ob6 = 0
                     Me.DataGridView6.Rows(n).DefaultCellStyle.BackColor = Color.Yellow
@@ -522,6 +529,7 @@ Partial Public Class FrmHS16
                 If Me.DataGridView7.Rows(n).Cells(3).Value Is DBNull.Value Then
                     Me.DataGridView7.Rows(n).Cells(3).Value = ""
                 End If
+                Me.DataGridView7.Rows(n).DefaultCellStyle = New DataGridViewCellStyle(Me.DataGridView7.Rows(n).DefaultCellStyle)
                 If Trim(Me.DataGridView7.Rows(n).Cells(3).Value).ToString = "" Then
                     ob7 = 0
                     Me.DataGridView7.Rows(n).DefaultCellStyle.BackColor = Color.Yellow
@@ -540,6 +548,7 @@ Partial Public Class FrmHS16
                 If Me.DataGridView8.Rows(n).Cells(3).Value Is DBNull.Value Then
                     Me.DataGridView8.Rows(n).Cells(3).Value = ""
                 End If
+                Me.DataGridView8.Rows(n).DefaultCellStyle = New DataGridViewCellStyle(Me.DataGridView8.Rows(n).DefaultCellStyle)
                 If Trim(Me.DataGridView8.Rows(n).Cells(3).Value).ToString = "" Then
                     ob8 = 0
                     Me.DataGridView8.Rows(n).DefaultCellStyle.BackColor = Color.Yellow
@@ -558,6 +567,7 @@ Partial Public Class FrmHS16
                 If Me.DataGridView9.Rows(n).Cells(3).Value Is DBNull.Value Then
                     Me.DataGridView9.Rows(n).Cells(3).Value = ""
                 End If
+                Me.DataGridView9.Rows(n).DefaultCellStyle = New DataGridViewCellStyle(Me.DataGridView9.Rows(n).DefaultCellStyle)
                 If Trim(Me.DataGridView9.Rows(n).Cells(3).Value).ToString = "" Then
                     ob9 = 0
                     Me.DataGridView9.Rows(n).DefaultCellStyle.BackColor = Color.Yellow

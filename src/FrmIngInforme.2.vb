@@ -381,9 +381,9 @@ Partial Public Class FrmIngInforme
         CodigoU = Date.Today.Date & "HS10-1"
         InformeU = "HS - AP - 10 - MPan"
 
-        ' Unlike the MS entries, this neither disables the hub nor focuses the form. Another menu
-        ' click can therefore replace CodigoU and InformeU while FrmHS10 is open.
+        Me.Enabled = False
         FrmHS10.Show()
+        FrmHS10.Focus()
     End Sub
 
     Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem33.Click
@@ -414,14 +414,18 @@ Partial Public Class FrmIngInforme
         CodigoU = Date.Today.Date & "HS10-2"
         InformeU = "HS - AP - 10 - TPan"
 
+        Me.Enabled = False
         FrmHS10.Show()
+        FrmHS10.Focus()
     End Sub
 
     Private Sub ToolStripMenuItem71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem71.Click
         CodigoU = Date.Today.Date & "HS10-3"
         InformeU = "HS - AP - 10 - MPas"
 
+        Me.Enabled = False
         FrmHS10.Show()
+        FrmHS10.Focus()
     End Sub
 
     Private Sub ToolStripMenuItem69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem69.Click
@@ -429,21 +433,27 @@ Partial Public Class FrmIngInforme
         CodigoU = Date.Today.Date & "HS11-1"
         InformeU = "HS - AP - 11 - MPan"
 
+        Me.Enabled = False
         FrmHS11.Show()
+        FrmHS11.Focus()
 
     End Sub
 
     Private Sub ToolStripMenuItem72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem72.Click
         CodigoU = Date.Today.Date & "HS11-2"
         InformeU = "HS - AP - 11 - TPan"
+        Me.Enabled = False
         FrmHS11.Show()
+        FrmHS11.Focus()
     End Sub
 
     Private Sub ToolStripMenuItem74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem74.Click
 
         CodigoU = Date.Today.Date & "HS11-3"
         InformeU = "HS - AP - 11 - MPas"
+        Me.Enabled = False
         FrmHS11.Show()
+        FrmHS11.Focus()
 
     End Sub
 
@@ -451,7 +461,9 @@ Partial Public Class FrmIngInforme
 
         CodigoU = Date.Today.Date & "HS12-1"
         InformeU = "HS - AP - 12 - MPan"
+        Me.Enabled = False
         FrmHS12.Show()
+        FrmHS12.Focus()
 
     End Sub
 
@@ -459,7 +471,9 @@ Partial Public Class FrmIngInforme
 
         CodigoU = Date.Today.Date & "HS12-2"
         InformeU = "HS - AP - 12 - TPan"
+        Me.Enabled = False
         FrmHS12.Show()
+        FrmHS12.Focus()
 
     End Sub
 
@@ -467,7 +481,9 @@ Partial Public Class FrmIngInforme
 
         CodigoU = Date.Today.Date & "HS12-3"
         InformeU = "HS - AP - 12 - MPas"
+        Me.Enabled = False
         FrmHS12.Show()
+        FrmHS12.Focus()
 
     End Sub
 
@@ -475,7 +491,9 @@ Partial Public Class FrmIngInforme
 
         CodigoU = Date.Today.Date & "HS13-1"
         InformeU = "HS - AP - 13 - MPan"
+        Me.Enabled = False
         FrmHS13.Show()
+        FrmHS13.Focus()
 
     End Sub
 
@@ -483,7 +501,9 @@ Partial Public Class FrmIngInforme
 
         CodigoU = Date.Today.Date & "HS13-2"
         InformeU = "HS - AP - 13 - TPan"
+        Me.Enabled = False
         FrmHS13.Show()
+        FrmHS13.Focus()
 
     End Sub
 
@@ -491,45 +511,59 @@ Partial Public Class FrmIngInforme
         CodigoU = Date.Today.Date & "HS13-3"
         InformeU = "HS - AP - 13 - MPas"
 
+        Me.Enabled = False
         FrmHS13.Show()
+        FrmHS13.Focus()
     End Sub
 
     Private Sub ToolStripMenuItem86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem86.Click
         CodigoU = Date.Today.Date & "HS14-1"
         InformeU = "HS - AP - 14 - MPan"
 
+        Me.Enabled = False
         FrmHS14.Show()
+        FrmHS14.Focus()
     End Sub
 
     Private Sub ToolStripMenuItem87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem87.Click
         CodigoU = Date.Today.Date & "HS14-2"
         InformeU = "HS - AP - 14 - TPan"
+        Me.Enabled = False
         FrmHS14.Show()
+        FrmHS14.Focus()
     End Sub
 
     Private Sub ToolStripMenuItem89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem89.Click
         CodigoU = Date.Today.Date & "HS14-3"
         InformeU = "HS - AP - 14 - MPas"
+        Me.Enabled = False
         FrmHS14.Show()
+        FrmHS14.Focus()
     End Sub
 
     Private Sub ToolStripMenuItem91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem91.Click
 
         CodigoU = Date.Today.Date & "HS15-1"
         InformeU = "HS - AP - 15 - MPan"
+        Me.Enabled = False
         FrmHS15.Show()
+        FrmHS15.Focus()
     End Sub
 
     Private Sub ToolStripMenuItem92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem92.Click
         CodigoU = Date.Today.Date & "HS15-2"
         InformeU = "HS - AP - 15 - TPan"
+        Me.Enabled = False
         FrmHS15.Show()
+        FrmHS15.Focus()
     End Sub
 
     Private Sub ToolStripMenuItem94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem94.Click
         CodigoU = Date.Today.Date & "HS15-3"
         InformeU = "HS - AP - 15 - MPas"
+        Me.Enabled = False
         FrmHS15.Show()
+        FrmHS15.Focus()
 
     End Sub
 

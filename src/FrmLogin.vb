@@ -78,7 +78,7 @@ Public Class FrmLogin
             FrmIngInforme.BtnHS03.Enabled = False
             FrmIngInforme.Button8.Enabled = False
             FrmIngInforme.Button10.Enabled = False
-            FrmIngInforme.Button5.Enabled = False
+            FrmIngInforme.Button1.Enabled = False
             FrmIngInforme.Button5.Enabled = False
             FrmIngInforme.Button4.Enabled = False
             FrmIngInforme.Button7.Enabled = False
@@ -120,7 +120,7 @@ Public Class FrmLogin
             FrmIngInforme.BtnHS03.Enabled = True
             FrmIngInforme.Button8.Enabled = True
             FrmIngInforme.Button10.Enabled = True
-            FrmIngInforme.Button5.Enabled = True
+            FrmIngInforme.Button1.Enabled = True
             FrmIngInforme.Button5.Enabled = True
             FrmIngInforme.Button4.Enabled = True
             FrmIngInforme.Button7.Enabled = True

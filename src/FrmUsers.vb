@@ -29,6 +29,11 @@ Public Class FrmUsers
             TxPassword.Focus()
             Exit Sub
         End If
+        If TxArea.Text = "" Then
+            MsgBox("Ingrese el nivel de seguridad", MsgBoxStyle.Information, "HACCP - LanlaLin")
+            TxArea.Focus()
+            Exit Sub
+        End If
         For i = 0 To APPCCDataSet1.Seguridad.Rows.Count - 1
             If CStr(APPCCDataSet1.Seguridad.Rows(i)("Password")) = TxPassword.Text And TxPassword.Text <> PassAnterior Then
                 MsgBox("La contraseña ya pertenece a otro usuario, ingrese otra", MsgBoxStyle.Information, "HACCP - LanlaLin")

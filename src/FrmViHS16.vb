@@ -215,6 +215,8 @@ Public Class FrmViHS16
                     DataGridView1.Rows(i).Cells(4).Value = ""
                 End If
 
+                ' Each row is coloured through a style of its own (Mono's rows share their template's).
+                DataGridView1.Rows(i).DefaultCellStyle = New DataGridViewCellStyle(DataGridView1.Rows(i).DefaultCellStyle)
                 If Trim(DataGridView1.Rows(i).Cells(4).Value).ToString = "" Then
                     DataGridView1.Rows(i).DefaultCellStyle.BackColor = Color.Yellow
                     SatisfactorioValue = False

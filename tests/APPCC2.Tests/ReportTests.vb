@@ -1,6 +1,6 @@
 ' The print previews of FrmConsulta and FrmAsistencia: each one shows, in the report inside its FrmVista form, just
 ' the rows that the query's filter selects, by month and by dates. The dates are chosen so that a range written day
-' first instead of month first (4-6 March read as 3 April-3 June) would show another row.
+' first instead of month first (5-6 March read as 3 May-3 June) would show another row; the range starts at 10:30.
 Public Class ReportTests
 
     <Fact>
@@ -37,7 +37,7 @@ Public Class ReportTests
         Assert.True(c.Enabled)
 
         c.RbCon02.Checked = True
-        c.DtCon01.Value = New Date(2024, 3, 4)
+        c.DtCon01.Value = New Date(2024, 3, 5, 10, 30, 0)
         c.DtCon02.Value = New Date(2024, 3, 6)
         ' A look at another tab leaves that tab's filter in the one the previews share.
         c.TabControl1.SelectedTab = c.TabPage3
@@ -76,7 +76,7 @@ Public Class ReportTests
         Assert.True(c.Enabled)
 
         c.RbFilEX.Checked = True
-        c.DTEx1.Value = New Date(2024, 3, 4)
+        c.DTEx1.Value = New Date(2024, 3, 5, 10, 30, 0)
         c.DtEx2.Value = New Date(2024, 3, 6)
         c.Button4.PerformClick()
         Assert.Equal({"Tema del 05/03/2024"}, Filas(Forms.FrmVistaEx.ReportViewer1, "TemasTra"))
@@ -141,7 +141,7 @@ Public Class ReportTests
         Assert.True(c.Enabled)
 
         c.RbQC2.Checked = True
-        c.DtQC1.Value = New Date(2024, 3, 4)
+        c.DtQC1.Value = New Date(2024, 3, 5, 10, 30, 0)
         c.DtQC2.Value = New Date(2024, 3, 6)
         c.Button17.PerformClick()
         Assert.Equal({"Queja del 05/03/2024"}, Filas(Forms.FrmVistaQC.ReportViewer1, "Observación"))
@@ -180,7 +180,7 @@ Public Class ReportTests
         Assert.True(c.Enabled)
 
         c.RbMesCMS2.Checked = True
-        c.DtCMS01.Value = New Date(2024, 3, 4)
+        c.DtCMS01.Value = New Date(2024, 3, 5, 10, 30, 0)
         c.DtCMS02.Value = New Date(2024, 3, 6)
         c.Button10.PerformClick()
         Assert.Equal({"MS - AP - 04 - 1"}, Filas(Forms.FrmVistaMS.ReportViewer1, "Informe"))

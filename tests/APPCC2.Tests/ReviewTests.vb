@@ -199,11 +199,13 @@ Public Class ReviewTests
         Assert.Equal("VIAS DE ACCESO, ZONA DE DESPERDICIOS Y ALREDEDORES", f.Label1.Text)
         Assert.Equal(6, f.DataGridView1.Rows.Count)
         Assert.Equal("No cumple. Baches", f.Txr.Text)
+        Assert.Equal({0, 1}, YellowRows(f.DataGridView1))
         f.BtnVisar.PerformClick()
         f.TxMeCo.Text = "Asfaltar el acceso"
         f.BtnVisar.PerformClick()
         Assert.False(Listed(code).Cells(4).Value)
         Assert.Equal("Existen 1 registros insatisfactorios sin visar", Listed(code).Cells(7).Value)
+        Assert.Equal({1}, YellowRows(f.DataGridView1))
         ClickRow(f.DataGridView1, 1)
         Assert.Equal("No cumple. Basura", f.Txr.Text)
         f.BtnVisar.PerformClick()

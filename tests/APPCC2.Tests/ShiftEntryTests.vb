@@ -39,6 +39,7 @@ Public Class ShiftEntryTests
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(hub.Button6, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
         Assert.True(hub.CMHS10.Visible)
         hub.ToolStripMenuItem66.PerformClick()
+        Assert.False(hub.Enabled)
         Dim code = Date.Today.Date & "HS10-1"
         Dim f = Forms.FrmHS10
         Assert.Equal("Mañana Panadería", f.Label2.Text)
@@ -93,10 +94,6 @@ Public Class ShiftEntryTests
 
         f.BtnNuevo.PerformClick()
         Assert.Equal({67, 6, 0}, {f.APPCCDataSet.HS16.Rows.Count, f.DataGridView1.Rows.Count, f.TabControl1.SelectedIndex})
-        f.BtnNuevo.PerformClick()
-        Assert.Equal({"Necesitan observación todas aquellas filas amarillas"}, Messages)
-        Assert.Equal(Drawing.Color.Yellow, f.DataGridView1.Rows(0).DefaultCellStyle.BackColor)
-        f.Button1.PerformClick()
         For page = 1 To 8
             f.BtnS.PerformClick()
             f.Button1.PerformClick()
@@ -104,10 +101,13 @@ Public Class ShiftEntryTests
         f.ComboBox1.SelectedIndex = 2
         Edit(f.DataGridView3, 1, 2, False)
         f.BtnNuevo.PerformClick()
-        Assert.Equal(2, Messages.Count)
+        Assert.Equal({"Necesitan observación todas aquellas filas amarillas"}, Messages)
+        Assert.Equal({0, 1, 2, 3, 4, 5}, YellowRows(f.DataGridView1))
+        Assert.Equal({1}, YellowRows(f.DataGridView3))
+        f.Button1.PerformClick()
         Edit(f.DataGridView3, 1, 3, "Pintar el techo")
         f.BtnNuevo.PerformClick()
-        Assert.Equal(2, Messages.Count)
+        Assert.Single(Messages)
         Assert.Equal("&Modificar Registro", f.BtnNuevo.Text)
         Assert.Equal(66, Stored().HS16.Select("Satisfactorio = True").Length)
         For n = 1 To 9

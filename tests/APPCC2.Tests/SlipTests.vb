@@ -23,6 +23,12 @@ Public Class SlipTests
             hub.BtnCerrar.PerformClick()
         Next
         Assert.Empty(Messages)
+        ' The administrator logs in at the ten-minute prompt while the hub is open: the complaints button comes back.
+        Forms.FrmAPPCC.BtnIngresar.PerformClick()
+        Forms.FrmLogin.Show()
+        Forms.FrmLogin.TxPassword.Text = AdminPassword
+        Forms.FrmLogin.BtnAceptar.PerformClick()
+        Assert.True(Forms.FrmIngInforme.Button1.Enabled)
     End Sub
 
     ' FrmHS02: reopening today's record showed the list's first point instead of the saved one.

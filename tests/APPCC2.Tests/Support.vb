@@ -60,6 +60,11 @@ Friend Module Support
         If cerrar Then d.Button2.PerformClick()
     End Sub
 
+    ' The rows of a grid painted yellow, the ones that still lack an observation or a measure.
+    Public Function YellowRows(grid As DataGridView) As Integer()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.DefaultCellStyle.BackColor = Drawing.Color.Yellow).Select(Function(r) r.Index).ToArray()
+    End Function
+
     Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse f.IsDisposed OrElse Not f.Visible Then Continue For

@@ -94,17 +94,18 @@ Public Class UserAndFormsTests
     End Sub
 
     <Fact>
-    Public Sub TheUserListRefusesEmptyOrTakenPasswordsAndLevelOneCannotCreateOrEditItsEquals()
+    Public Sub TheUserListRefusesEmptyOrTakenPasswordsOrAnEmptyLevelAndLevelOneCannotCreateOrEditItsEquals()
         Login()
         Forms.FrmAPPCC.BtnLogin.PerformClick()
         Forms.FrmModLogin.Button1.PerformClick()
         Dim u = Forms.FrmUsers
         u.TxResponsable.Text = "Luis"
-        u.TxArea.Text = "1"
         u.BtnGuardar.PerformClick()
         u.TxPassword.Text = AdminPassword
         u.BtnGuardar.PerformClick()
-        Assert.Equal({"Ingrese una contraseña", "La contraseña ya pertenece a otro usuario, ingrese otra"}, Messages)
+        u.TxArea.Text = "1"
+        u.BtnGuardar.PerformClick()
+        Assert.Equal({"Ingrese una contraseña", "Ingrese el nivel de seguridad", "La contraseña ya pertenece a otro usuario, ingrese otra"}, Messages)
         Assert.False(u.IsDisposed)
         u.TxPassword.Text = "luis1"
         u.BtnGuardar.PerformClick()
@@ -117,7 +118,7 @@ Public Class UserAndFormsTests
         Elegir("Rosa")
         Forms.FrmModLogin.Button2.PerformClick()
         Assert.Equal({"Usted no cuenta con los privilegios para crear un usuario nuevo",
-                      "Usted no cuenta con los privilegios para modificar este usuario"}, Messages.Skip(2))
+                      "Usted no cuenta con los privilegios para modificar este usuario"}, Messages.Skip(3))
         Assert.False(Application.OpenForms.OfType(Of APPCC2.FrmUsers)().Any())
         Assert.True(Forms.FrmModLogin.Enabled)
     End Sub
