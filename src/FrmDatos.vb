@@ -21,6 +21,8 @@ Public Class FrmDatos
         ' Column 2 is the hidden T column. Stamping it with the current category on every edit
         ' means new rows are saved under this category and stay visible through the filter.
         DataGridView1.CurrentRow.Cells(2).Value = ModAPPCC.CodDatos
+        ' An edit in the last row leaves an empty row below it for the next name.
+        If e.RowIndex = DataGridView1.Rows.Count - 1 Then APPCCDataSet.Datos.Rows.Add(Nothing, "", ModAPPCC.CodDatos)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -29,8 +31,9 @@ Public Class FrmDatos
         If Button1.Text = "&Nuevo o Modificar" Then
             Button1.Text = "&Guardar"
             DataGridView1.ReadOnly = False
-            ' The new-row line is offered only while editing: Mono's grid keeps adding rows through it.
-            DataGridView1.AllowUserToAddRows = True
+            ' Names are typed into an empty row of the list (the grid's new-row line loses them
+            ' under Mono); the empty rows left are deleted when saving.
+            APPCCDataSet.Datos.Rows.Add(Nothing, "", ModAPPCC.CodDatos)
             DataGridView1.Focus()
             ' Clearing the box fires TextChanged, which resets the filter to this category with
             ' any name.
@@ -43,7 +46,6 @@ Public Class FrmDatos
             TextBox1.Enabled = True
             DataGridView1.ReadOnly = True
             BindingSource.EndEdit()
-            DataGridView1.AllowUserToAddRows = False
 
             Button1.Text = "&Nuevo o Modificar"
 
@@ -233,7 +235,6 @@ Public Class FrmDatos
             DatosTableAdapter.Fill(APPCCDataSet.Datos)
 
             DataGridView1.ReadOnly = True
-            DataGridView1.AllowUserToAddRows = False
 
             TextBox1.Enabled = True
 

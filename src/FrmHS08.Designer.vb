@@ -252,6 +252,7 @@ Partial Class FrmHS08
         '
         'DgHS08
         '
+        Me.DgHS08.AllowUserToAddRows = False
         Me.DgHS08.AutoGenerateColumns = False
         Me.DgHS08.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DgHS08.BorderStyle = System.Windows.Forms.BorderStyle.None

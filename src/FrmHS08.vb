@@ -217,6 +217,9 @@ Public Class FrmHS08
                 EnableFalse(True, False)
                 DgHS08.Enabled = True
                 APPCCDataSet.HS08.Columns("Codigo").DefaultValue = CodigoA
+                ' Attendees are typed into an empty row of the session (the grid's new-row line
+                ' loses them under Mono); rows left without a name are not saved.
+                APPCCDataSet.HS08.Rows.Add()
                 BtnModAsis.Text = "&Guardar Asistencia"
                 BtnSalir.Text = "&Cancelar"
             Else
@@ -225,6 +228,9 @@ Public Class FrmHS08
                 BtnNuevoEx.Text = "&Nueva Exposición"
                 BtnModEx.Text = "&Modificar Exposición"
                 BtnModAsis.Text = "&Modificar Asistencia"
+                For Each vacia As DataRow In APPCCDataSet.HS08.Select("Trim(IsNull(Nombre, '')) = ''")
+                    vacia.Delete()
+                Next
                 ' The attendance edits are saved, then HS08 is reloaded from the database.
                 HS08TableAdapter.Update(APPCCDataSet.HS08)
                 HS08TableAdapter.Fill(APPCCDataSet.HS08)
@@ -235,6 +241,8 @@ Public Class FrmHS08
         ' Every cell edit stamps the current session's Codigo into hidden column 1. This is how
         ' attendance rows typed into the grid get linked to the displayed session.
         DgHS08.CurrentRow.Cells(1).Value = CodigoA
+        ' An edit in the last row leaves an empty row below it for the next attendee.
+        If e.RowIndex = DgHS08.Rows.Count - 1 Then APPCCDataSet.HS08.Rows.Add()
     End Sub
 #End Region
     Private Sub MeFecha_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MeFecha.KeyPress

@@ -100,7 +100,7 @@ Public Class DataTests
         TypeInList("Pan integral", 0)
         Assert.Equal({"Pan integral"}, f.ComboBox1.Items.Cast(Of String)())
         f.Button1.PerformClick()
-        TypeInList("", 0)
+        TypeInList(" ", 0)
         Assert.Equal({""}, f.ComboBox1.Items.Cast(Of String)())
     End Sub
 End Class

@@ -1,18 +1,5 @@
 Public Class RecordsTests
 
-    ' Clicks a cell of the grid's current row and types a value into it, as a user does; True
-    ' ticks a check box.
-    Private Sub TypeInto(grid As DataGridView, column As Integer, value As Object)
-        grid.CurrentCell = grid.CurrentRow.Cells(column)
-        grid.BeginEdit(True)
-        If TypeOf grid.EditingControl Is TextBox Then
-            grid.EditingControl.Text = value
-        Else
-            CType(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = value
-        End If
-        grid.EndEdit()
-    End Sub
-
     ' Opens the training form from the hub and records a session with the given speaker.
     Private Function NewSession(speaker As String) As FrmHS08
         Dim f = Forms.FrmHS08
@@ -55,30 +42,40 @@ Public Class RecordsTests
         Assert.Equal("Lic. Rojas", f.TxEx.Text)
     End Sub
 
+    ' "Modificar Asistencia", the attendees typed one below the other from the last row, each line
+    ' with Tab between the cells and Enter at its end, and "Guardar Asistencia".
+    Private Sub TypeAttendance(f As FrmHS08, ParamArray lines As String())
+        f.BtnModAsis.PerformClick()
+        Assert.True(f.DgHS08.Enabled)
+        For Each line In lines
+            ClickCell(f.DgHS08, f.DgHS08.Rows.Count - 1, 2)
+            TypeKeys(f.DgHS08, line & vbCr)
+        Next
+        f.BtnModAsis.PerformClick()
+        Assert.Equal("&Modificar Asistencia", f.BtnModAsis.Text)
+    End Sub
+
     <Fact>
     Public Sub TheAttendanceOfASessionIsRecordedAndFilteredInTheQueries()
         Login()
         OpenTraining()
         Dim f = NewSession("Ing. Pérez")
-        f.BtnModAsis.PerformClick()
-        Assert.True(f.DgHS08.Enabled)
-        ' The click on the empty last row adds the row being typed, which becomes the current one.
-        f.DgHS08.CurrentCell = f.DgHS08.Rows(f.DgHS08.NewRowIndex).Cells(2)
-        Dim person = {"Ana Torres", "41234567", "Operaria", "Panadería", True, "Ninguna"}
-        For c = 0 To 5
-            TypeInto(f.DgHS08, c + 2, person(c))
-        Next
-        ' Leaving the row commits it before "Guardar Asistencia".
-        f.DgHS08.CurrentCell = f.DgHS08.Rows(0).Cells(2)
-        f.BtnModAsis.PerformClick()
-        Assert.Equal("&Modificar Asistencia", f.BtnModAsis.Text)
+        NewSession("Lic. Rojas")
+        TypeAttendance(f, "Luis Ramos" & vbTab & "42345678", "Rosa Díaz" & vbTab & "43456789")
+        f.BtnAnterior.PerformClick()
+        Assert.Equal("Ing. Pérez", f.TxEx.Text)
+        TypeAttendance(f, "Ana Torres" & vbTab & "41234567" & vbTab & "Operaria" & vbTab & "Panadería" & vbTab & " " & vbTab & "Ninguna")
+        Dim stored As New APPCC2.APPCCDataSet1
+        f.HS08TableAdapter.Fill(stored.HS08)
+        Assert.Equal({"Ing. Pérez Ana Torres", "Lic. Rojas Luis Ramos", "Lic. Rojas Rosa Díaz"},
+                     stored.HS08.Rows.Cast(Of DataRow)().Select(Function(r) f.APPCCDataSet.Exposicion.Select("Codigo = '" & r("Codigo") & "'").Single()("Expositor") & " " & r("Nombre")).OrderBy(Function(s) s))
         f.BtnSalir.PerformClick()
         Forms.FrmIngInforme.BtnCerrar.PerformClick()
 
         Forms.FrmAPPCC.BtnConsulta.PerformClick()
         Dim q = Forms.FrmConsulta
         q.TabControl1.SelectedTab = q.TabPage3
-        Assert.Equal(1, q.DgEx.Rows.Count)
+        q.DgEx.CurrentCell = q.DgEx.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells(2).Value = "Ing. Pérez").Cells(2)
         q.Button3.PerformClick()
         Assert.False(q.Enabled)
         Dim a = Forms.FrmAsistencia
@@ -113,16 +110,17 @@ Public Class RecordsTests
         hub.Button2.PerformClick()
         Dim h = Forms.FrmHS02
         h.BtnNuevo.PerformClick()
-        For Each point In {"Grifo de cocina", "Tanque elevado"}
-            h.Button1.PerformClick()
-            Assert.False(h.Enabled)
-            TypeInList(point, cerrar:=False)
-            Forms.FrmDatos.Button2.PerformClick()
-            Assert.Contains(point, h.Textbox1.Items.Cast(Of String))
-        Next
         h.Button1.PerformClick()
-        Assert.Equal({"Grifo de cocina", "Tanque elevado"}, Names())
+        Assert.False(h.Enabled)
+        TypeInList("Grifo de cocina", cerrar:=False)
+        TypeInList("Tanque elevado", cerrar:=False)
+        Forms.FrmDatos.Button2.PerformClick()
+        Assert.Equal({"Grifo de cocina", "Tanque elevado"}, h.Textbox1.Items.Cast(Of String))
+        h.Button1.PerformClick()
         Dim d = Forms.FrmDatos
+        d.Button1.PerformClick()
+        d.Button2.PerformClick()
+        Assert.Equal({"Grifo de cocina", "Tanque elevado"}, Names())
         d.TextBox1.Text = "TANQUE"
         Assert.Equal({"Tanque elevado"}, Names())
         d.TextBox1.Text = ""

@@ -198,8 +198,7 @@ Public Class ReportTests
     End Sub
 
     ' Records a training session in FrmHS08 and, when names are given, who attended it (the first one) and who did
-    ' not. Attendance goes into the table behind the grid, keyed by the session as the grid's CellBeginEdit does:
-    ' Mono's DataGridView crashes when a row is added through its new-row.
+    ' not, typed into the attendance grid.
     Private Sub Exposicion(fecha As String, tema As String, ParamArray asistentes As String())
         Dim h = Forms.FrmHS08
         h.BtnNuevoEx.PerformClick()
@@ -211,9 +210,9 @@ Public Class ReportTests
         h.BtnNuevoEx.PerformClick()
         If asistentes.Length = 0 Then Exit Sub
         h.BtnModAsis.PerformClick()
-        Dim sesion = h.APPCCDataSet.Exposicion.Select("TemasTra = '" & tema & "'").Single()("Codigo")
         For i = 0 To asistentes.Length - 1
-            h.APPCCDataSet.HS08.Rows.Add(Nothing, sesion, asistentes(i), 40000001 + i, "Operario", "Panadería", i = 0, If(i = 0, "", "Enfermo"))
+            ClickCell(h.DgHS08, h.DgHS08.Rows.Count - 1, 2)
+            TypeKeys(h.DgHS08, asistentes(i) & vbTab & 40000001 + i & vbTab & "Operario" & vbTab & "Panadería" & vbTab & If(i = 0, " " & vbCr, vbTab & "Enfermo" & vbCr))
         Next
         h.BtnModAsis.PerformClick()
     End Sub

@@ -143,14 +143,7 @@ Public Class ReviewTests
         Dim e = Forms.FrmHS02
         e.BtnNuevo.PerformClick()
         e.Button1.PerformClick()
-        Dim d = Forms.FrmDatos
-        d.Button1.PerformClick()
-        d.DataGridView1.CurrentCell = d.DataGridView1.Rows(d.DataGridView1.NewRowIndex).Cells(1)
-        d.DataGridView1.BeginEdit(True)
-        d.DataGridView1.EditingControl.Text = "Tanque elevado"
-        d.DataGridView1.EndEdit()
-        d.Button1.PerformClick()
-        d.Button2.PerformClick()
+        TypeInList("Tanque elevado")
         e.MaskedTextBox1.Text = "08"
         e.BtnNuevo.PerformClick()
         CloseEntry(e.BtnCancelar)

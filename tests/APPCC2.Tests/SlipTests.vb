@@ -32,8 +32,6 @@ Public Class SlipTests
     End Sub
 
     ' FrmHS02: reopening today's record showed the list's first point instead of the saved one.
-    ' The two points go into FrmDatos's list as rows (Mono does not let its grid's new row be
-    ' typed into) and are saved with its "&Guardar".
     <Fact>
     Public Sub ReopeningTodaysChlorineRecordShowsItsSavedPoint()
         Login()
@@ -41,11 +39,8 @@ Public Class SlipTests
         Forms.FrmIngInforme.Button2.PerformClick()
         Forms.FrmHS02.BtnNuevo.PerformClick()
         Forms.FrmHS02.Button1.PerformClick()
-        Forms.FrmDatos.Button1.PerformClick()
-        Forms.FrmDatos.APPCCDataSet.Datos.Rows.Add(Nothing, "Grifo cocina", CodDatos)
-        Forms.FrmDatos.APPCCDataSet.Datos.Rows.Add(Nothing, "Grifo almacén", CodDatos)
-        Forms.FrmDatos.Button1.PerformClick()
-        Forms.FrmDatos.Button2.PerformClick()
+        TypeInList("Grifo cocina", cerrar:=False)
+        TypeInList("Grifo almacén")
         Forms.FrmHS02.Textbox1.Text = "Grifo almacén"
         Forms.FrmHS02.MaskedTextBox1.Text = "04"
         Forms.FrmHS02.BtnNuevo.PerformClick()

@@ -44,20 +44,44 @@ Friend Module Support
         Forms.FrmLogin.BtnAceptar.PerformClick()
     End Sub
 
-    ' On the list that a "&Buscar" button opened (FrmDatos): "&Nuevo o Modificar", the name typed into a
-    ' row (the new row when none is given), "&Guardar", and "&Cerrar" unless the list is to stay open.
+    ' On the list that a "&Buscar" button opened (FrmDatos): "&Nuevo o Modificar", a click on a row (the
+    ' last one when none is given), the name typed with Enter, "&Guardar", and "&Cerrar" unless the list
+    ' is to stay open.
     Public Sub TypeInList(name As String, Optional row As Integer = -1, Optional cerrar As Boolean = True)
         Dim d = Forms.FrmDatos
         Dim grid = d.DataGridView1
         d.Button1.PerformClick()
-        Dim cell = grid.Rows(If(row < 0, grid.NewRowIndex, row)).Cells(1)
-        Assert.False(cell.ReadOnly)
-        grid.CurrentCell = cell
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = name
-        grid.EndEdit()
+        ClickCell(grid, If(row < 0, grid.Rows.Count - 1, row), 1)
+        TypeKeys(grid, name & vbCr)
         d.Button1.PerformClick()
         If cerrar Then d.Button2.PerformClick()
+    End Sub
+
+    ' The mouse and the keyboard as the message loop hands them to a grid, which has the focus: a message
+    ' goes through the control's key preprocessing, then to its window procedure.
+    Private Sub Send(grid As DataGridView, msg As Integer, wParam As Integer, lParam As Integer)
+        Dim m = Message.Create(grid.Handle, msg, New IntPtr(wParam), New IntPtr(lParam))
+        If msg >= &H100 AndAlso msg <= &H102 AndAlso grid.PreProcessMessage(m) Then Return
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {m})
+    End Sub
+
+    ' A left click in the middle of a cell.
+    Public Sub ClickCell(grid As DataGridView, row As Integer, column As Integer)
+        Dim r = grid.GetCellDisplayRectangle(column, row, False)
+        Dim point = ((r.Top + r.Height \ 2) << 16) Or (r.Left + r.Width \ 2)
+        Send(grid, &H201, 1, point)
+        Send(grid, &H202, 0, point)
+    End Sub
+
+    ' Keys pressed one after another: vbTab and vbCr are the Tab and Enter keys, any other character is
+    ' typed (key down, the character, key up).
+    Public Sub TypeKeys(grid As DataGridView, text As String)
+        For Each c In text
+            Dim key = If(c = vbTab, Keys.Tab, If(c = vbCr, Keys.Enter, CType(AscW(Char.ToUpperInvariant(c)), Keys)))
+            Send(grid, &H100, key, 1)
+            If key <> Keys.Tab AndAlso key <> Keys.Enter Then Send(grid, &H102, AscW(c), 1)
+            Send(grid, &H101, key, 1)
+        Next
     End Sub
 
     ' The rows of a grid painted yellow, the ones that still lack an observation or a measure.
