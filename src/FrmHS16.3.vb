@@ -405,11 +405,11 @@ Partial Public Class FrmHS16
                 If Me.DataGridView1.Rows(n).Cells(3).Value Is DBNull.Value Then
                     Me.DataGridView1.Rows(n).Cells(3).Value = ""
                 End If
+                ' Each row is coloured through a style of its own (Mono's rows share their template's).
+                Me.DataGridView1.Rows(n).DefaultCellStyle = New DataGridViewCellStyle(Me.DataGridView1.Rows(n).DefaultCellStyle)
                 ' Blank or space-only text counts as no observation. For example, three failed
                 ' rows with one left blank give ob1 = 0 and FV1 = 2, and the blank row turns
                 ' yellow.
-                ' Each row is coloured through a style of its own (Mono's rows share their template's).
-                Me.DataGridView1.Rows(n).DefaultCellStyle = New DataGridViewCellStyle(Me.DataGridView1.Rows(n).DefaultCellStyle)
                 If Trim(Me.DataGridView1.Rows(n).Cells(3).Value).ToString = "" Then
                     ob1 = 0
                     Me.DataGridView1.Rows(n).DefaultCellStyle.BackColor = Color.Yellow
