@@ -147,12 +147,6 @@ Public Class RecordsTests
         Assert.Empty(Messages)
     End Sub
 
-    ' Clicks a row of a query grid.
-    Private Sub Choose(grid As DataGridView, row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(1)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub TheTransportDispatchAndCalibrationQueriesListTheSavedRowsAndShowTheChosenOne()
         Login()
@@ -218,21 +212,21 @@ Public Class RecordsTests
         Dim q = Forms.FrmConsulta
         q.TabControl1.SelectedTab = q.TabPage8
         Assert.Equal(2, q.DgHS20.Rows.Count)
-        Choose(q.DgHS20, 1)
+        ClickRow(q.DgHS20, 1)
         Assert.Equal({"80", "Pan de molde", "Transportes Lima", "ABC-80", "20123456789", "Mercado central", "Entrega de 80"},
                      {q.TxHS2001.Text, q.TxHS2002.Text, q.TxHS2003.Text, q.TxHS2004.Text, q.TxHS2005.Text, q.TxHS2006.Text, q.TxHS2007.Text})
         q.TabControl1.SelectedTab = q.TabPage4
         Assert.Equal(2, q.DgHS19.Rows.Count)
-        Choose(q.DgHS19, 1)
+        ClickRow(q.DgHS19, 1)
         Assert.Equal({"Transportes Lima", "XYZ-2", "Hipoclorito", "Revisión XYZ-2"},
                      {q.TxHS1902.Text, q.TxHS1903.Text, q.TxHS1904.Text, q.TxHS1905.Text})
         Assert.True(q.CkHS1901.Checked)
         Assert.True(q.CkHs1902.Checked)
-        Choose(q.DgHS19, 0)
+        ClickRow(q.DgHS19, 0)
         Assert.False(q.CkHS1901.Checked)
         q.TabControl1.SelectedTab = q.TabPage6
         Assert.Equal(2, q.DgCalib.Rows.Count)
-        Choose(q.DgCalib, 1)
+        ClickRow(q.DgCalib, 1)
         Assert.Equal({"09:00", "Termómetro de horno", "Metrología SAC", "Patrón Termómetro de horno", "Conforme"},
                      {q.TxCalib02.Text, q.TxCalib03.Text, q.TxCalib04.Text, q.TxCalib05.Text, q.TxCalib06.Text})
     End Sub

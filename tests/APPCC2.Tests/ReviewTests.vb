@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Reflection
 
 ' Signing off ("visar") a record from the main list (H02, V02-V15, M20): the record is entered through the
 ' hub, selected in FrmAPPCC's list and opened with "Ver informe"; its review form shows it, refuses to sign an
@@ -12,12 +11,6 @@ Public Class ReviewTests
         grid.CurrentCell = grid.Rows(row).Cells(column)
         grid.CurrentCell.Value = value
         grid.CurrentCell = grid.Rows(If(row = 0, 1, 0)).Cells(column)
-    End Sub
-
-    ' Clicks a row of a grid.
-    Private Sub ClickRow(grid As DataGridView, row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(1)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
     End Sub
 
     ' The row of the main list that shows the record with this code.

@@ -84,6 +84,12 @@ Friend Module Support
         Next
     End Sub
 
+    ' Makes a row of a grid the current one and raises the grid's Click, as the forms' row clicks are handled.
+    Public Sub ClickRow(grid As DataGridView, row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(1)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+    End Sub
+
     ' The rows of a grid painted yellow, the ones that still lack an observation or a measure.
     Public Function YellowRows(grid As DataGridView) As Integer()
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.DefaultCellStyle.BackColor = Drawing.Color.Yellow).Select(Function(r) r.Index).ToArray()

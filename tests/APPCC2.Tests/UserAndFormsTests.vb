@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' The three forms written from their callers: FrmUsers (L07, L08 and the rules of the user list), FrmHS19 (E17)
 ' and acerca_software (X01). Each test goes from the login through the windows that open them.
 Public Class UserAndFormsTests
@@ -29,12 +27,6 @@ Public Class UserAndFormsTests
     Private Sub Elegir(responsable As String)
         Dim grid = Forms.FrmModLogin.DgSeguridad
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells(1).Value = responsable).Cells(1)
-    End Sub
-
-    ' Clicks a row of a grid.
-    Private Sub ClickRow(row As DataGridViewRow)
-        row.DataGridView.CurrentCell = row.Cells(1)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(row.DataGridView, {EventArgs.Empty})
     End Sub
 
     <Fact>
@@ -165,7 +157,7 @@ Public Class UserAndFormsTests
         Dim c = Forms.FrmConsulta
         c.TabControl1.SelectedTab = c.TabPage4
         Assert.Equal({"ABC-123", "XYZ-789"}, c.DgHS19.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(5).Value))
-        ClickRow(c.DgHS19.Rows(1))
+        ClickRow(c.DgHS19, 1)
         Assert.Equal({Format(Date.Today, "dd/MM/yyyy"), "Transportes Lima", "XYZ-789", "Cloro", "Se lavó el piso del camión"},
                      {c.TxHS1901.Text, c.TxHS1902.Text, c.TxHS1903.Text, c.TxHS1904.Text, c.TxHS1905.Text})
         Assert.Equal({False, True}, {c.CkHS1901.Checked, c.CkHs1902.Checked})
