@@ -28,8 +28,8 @@ Public Class FrmAsistencia
     Dim FAs As String
     ' Single quotes are doubled so a typed apostrophe stays inside the LIKE literal.
     FC = " And (Nombre like '%" & Replace(TextBox1.Text, "'", "''") & "%')"
-    Fil = " And (DNI = " & TextBox2.Text & ")"
-    ' An empty or zero DNI box turns the equality clause, e.g. "DNI = )", into " And (DNI > 0)",
+    Fil = " And (DNI = " & Str(Val(TextBox2.Text)) & ")"
+    ' An empty or zero DNI box turns the equality clause, e.g. "DNI = 0", into " And (DNI > 0)",
     ' which keeps every row with a positive DNI.
     If Val(TextBox2.Text) <= 0 Then Fil = " And (DNI > " & Val(TextBox2.Text) & ")"
     F = " And (Cargo like '%" & Replace(TextBox3.Text, "'", "''") & "%')"
