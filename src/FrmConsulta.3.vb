@@ -61,10 +61,10 @@ Partial Public Class FrmConsulta
         Dim i As Integer
         ' A name found in several matching rows is added once per row.
         For i = 0 To APPCCDataSet.Datos.Rows.Count - 1
-            If APPCCDataSet.Datos.Rows(i).Item("T") = "I" Then
+            If APPCCDataSet.Datos.Rows(i).Item("T").ToString = "I" Then
                 ComboBox7.Items.Add(APPCCDataSet.Datos.Rows(i).Item("N").ToString)
             End If
-            If APPCCDataSet.Datos.Rows(i).Item("T") = "U" Then
+            If APPCCDataSet.Datos.Rows(i).Item("T").ToString = "U" Then
                 ComboBox6.Items.Add(APPCCDataSet.Datos.Rows(i).Item("N").ToString)
             End If
         Next
@@ -86,7 +86,7 @@ Partial Public Class FrmConsulta
         Dim j As Integer
         For j = 0 To APPCCDataSet.Datos.Rows.Count - 1
             ' The same "E" rows fill ComboBox14 below, so both lists hold the same names.
-            If APPCCDataSet.Datos.Rows(j).Item("T") = "E" Then
+            If APPCCDataSet.Datos.Rows(j).Item("T").ToString = "E" Then
                 ComboBox12.Items.Add(APPCCDataSet.Datos.Rows(j).Item("N").ToString)
             End If
         Next
@@ -110,7 +110,7 @@ Partial Public Class FrmConsulta
         ComboBox14.Items.Add("Todos")
         Dim l As Integer
         For l = 0 To APPCCDataSet.Datos.Rows.Count - 1
-            If APPCCDataSet.Datos.Rows(l).Item("T") = "E" Then
+            If APPCCDataSet.Datos.Rows(l).Item("T").ToString = "E" Then
                 ComboBox14.Items.Add(APPCCDataSet.Datos.Rows(l).Item("N").ToString)
             End If
         Next
