@@ -85,6 +85,7 @@ Public Class FrmControlPlagas
                 NuevoControl()
 
                 'Actualizar Tablas
+                ControlplagasBindingSource.EndEdit()
                 Me.ControlPlagasTableAdapter.Update(Me.AppccDataSet.ControlPlagas)
                 Me.ControlTableAdapter.Update(Me.AppccDataSet.Control)
 
