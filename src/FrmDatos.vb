@@ -121,9 +121,9 @@ Public Class FrmDatos
                     FrmHS02.Textbox1.Items.Add("") 'añadimos items
                     FrmHS02.Textbox1.Text = ""
                 Else
-                    ' The text comes from the grid's current row, column 1 (N), not from the first
-                    ' item added above.
-                    FrmHS02.Textbox1.Text = DataGridView1.CurrentRow.Cells(1).Value.ToString 'ponemos el 1º item
+                    ' The text comes from the grid's current row, column 1 (N), and from the first
+                    ' item added above only when the grid shows no row.
+                    FrmHS02.Textbox1.Text = TextoFilaActual(FrmHS02.Textbox1.Items(0).ToString) 'ponemos el 1º item
                 End If
             End If
 
@@ -142,7 +142,7 @@ Public Class FrmDatos
                     FrmHS19.ComboBox1.Items.Add("") 'añadimos items
                     FrmHS19.ComboBox1.Text = ""
                 Else
-                    FrmHS19.ComboBox1.Text = DataGridView1.CurrentRow.Cells(1).Value.ToString 'ponemos el 1º item
+                    FrmHS19.ComboBox1.Text = TextoFilaActual(FrmHS19.ComboBox1.Items(0).ToString) 'ponemos el 1º item
                 End If
             End If
 
@@ -161,7 +161,7 @@ Public Class FrmDatos
                     FrmHS20.ComboBox1.Items.Add("") 'añadimos items
                     FrmHS20.ComboBox1.Text = ""
                 Else
-                    FrmHS20.ComboBox1.Text = DataGridView1.CurrentRow.Cells(1).Value.ToString 'ponemos el 1º item
+                    FrmHS20.ComboBox1.Text = TextoFilaActual(FrmHS20.ComboBox1.Items(0).ToString) 'ponemos el 1º item
                 End If
             End If
 
@@ -180,7 +180,7 @@ Public Class FrmDatos
                     FrmHS20.ComboBox2.Items.Add("") 'añadimos items
                     FrmHS20.ComboBox2.Text = ""
                 Else
-                    FrmHS20.ComboBox2.Text = DataGridView1.CurrentRow.Cells(1).Value.ToString 'ponemos el 1º item
+                    FrmHS20.ComboBox2.Text = TextoFilaActual(FrmHS20.ComboBox2.Items(0).ToString) 'ponemos el 1º item
                 End If
             End If
 
@@ -205,7 +205,7 @@ Public Class FrmDatos
                     FrmCalib.ComboBox1.Items.Add("") 'añadimos items
                     FrmCalib.ComboBox1.Text = ""
                 Else
-                    FrmCalib.ComboBox1.Text = DataGridView1.CurrentRow.Cells(1).Value.ToString 'ponemos el 1º item
+                    FrmCalib.ComboBox1.Text = TextoFilaActual(FrmCalib.ComboBox1.Items(0).ToString) 'ponemos el 1º item
                 End If
             End If
 
@@ -224,7 +224,7 @@ Public Class FrmDatos
                     FrmCalib.ComboBox2.Items.Add("") 'añadimos items
                     FrmCalib.ComboBox2.Text = ""
                 Else
-                    FrmCalib.ComboBox2.Text = DataGridView1.CurrentRow.Cells(1).Value.ToString 'ponemos el 1º item
+                    FrmCalib.ComboBox2.Text = TextoFilaActual(FrmCalib.ComboBox2.Items(0).ToString) 'ponemos el 1º item
                 End If
             End If
 
@@ -248,6 +248,11 @@ Public Class FrmDatos
         BindingSource.Filter = "T=" & "'" & ModAPPCC.CodDatos & "'" & " and N like '%" & EscaparLike(TextBox1.Text) & "%'" 'codigo SNCB
 
     End Sub
+
+    Private Function TextoFilaActual(ByVal primero As String) As String
+        If DataGridView1.CurrentRow Is Nothing Then Return primero
+        Return DataGridView1.CurrentRow.Cells(1).Value.ToString
+    End Function
 
     ''' <summary>
     ''' Makes the search text literal inside a DataColumn LIKE expression. The wildcards and
