@@ -412,6 +412,7 @@ Public Class FrmHEU
         ElseIf BtnCancelar.Text = "&Cancelar" Then
             BtnCancelar.Text = "&Cerrar"
             BtnNuevo.Text = "&Modificar Registro"
+            Button1.Enabled = False
             DgHEU1.Enabled = False
             DgHEU2.Enabled = False
             DgHEU3.Enabled = False
@@ -440,6 +441,7 @@ Public Class FrmHEU
             If faltaobservacion = 0 Then
                 BtnCancelar.Text = "&Cerrar"
                 x = 1
+                Button1.Enabled = False
                 DgHEU1.Enabled = False
                 DgHEU2.Enabled = False
                 DgHEU3.Enabled = False
