@@ -74,6 +74,7 @@ Public Class FrmHS07
                 ' The Control row has to be built before the Control update below, or today's
                 ' result is not saved.
                 NuevoControl()
+                Me.BindingSource.EndEdit()
                 HS07TableAdapter.Update(APPCCDataSet.HS07)
                 ControlTableAdapter.Update(Me.APPCCDataSet.Control)
                 Me.ControlTableAdapter.Fill(Me.APPCCDataSet.Control)
