@@ -58,6 +58,7 @@ Public Class FrmHS10
             DgControlPlagas.Focus()
         ElseIf BtnNuevo.Text = "&Guardar" Then
 
+            Me.BindingSource.EndEdit()
             Call Satisfactorio()
             If faltaobservacion = 0 Then
                 BtnCancelar.Text = "&Cerrar"
