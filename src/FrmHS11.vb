@@ -82,6 +82,7 @@ Public Class FrmHS11
                 BtnNuevo.Text = "&Modificar Registro"
                 NuevoControl()
 
+                Me.BindingSource.EndEdit()
                 Me.HS11TableAdapter.Update(Me.APPCCDataSet.HS11)
                 Me.ControlTableAdapter.Update(Me.APPCCDataSet.Control)
                 Me.ControlTableAdapter.Fill(Me.APPCCDataSet.Control)
