@@ -88,6 +88,7 @@ Public Class FrmHS13
                 ' This must run before the two Update calls, because the new Control row it adds
                 ' is saved by the Control update.
                 NuevoControl()
+                Me.BindingSource.EndEdit()
                 Me.HS13TableAdapter.Update(APPCCDataSet.HS13)
                 Me.ControlTableAdapter.Update(APPCCDataSet.Control)
                 ControlTableAdapter.Fill(APPCCDataSet.Control)
