@@ -72,6 +72,7 @@ Public Class FrmHS14
                 DgControlPlagas.Enabled = False
                 BtnNuevo.Text = "&Modificar Registro"
                 NuevoControl()
+                Me.BindingSource.EndEdit()
                 Me.HS14TableAdapter.Update(Me.APPCCDataSet.HS14)
                 Me.ControlTableAdapter.Update(Me.APPCCDataSet.Control)
                 Me.ControlTableAdapter.Fill(Me.APPCCDataSet.Control)
