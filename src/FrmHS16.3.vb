@@ -419,6 +419,8 @@ Partial Public Class FrmHS16
                     Me.DataGridView1.Rows(n).DefaultCellStyle.BackColor = Color.White
                     FV1 = FV1 + 1
                 End If
+            Else
+                Me.DataGridView1.Rows(n).DefaultCellStyle.BackColor = Color.White
             End If
 
         Next
@@ -438,6 +440,8 @@ Partial Public Class FrmHS16
                     Me.DataGridView2.Rows(n).DefaultCellStyle.BackColor = Color.White
                     FV2 = FV2 + 1
                 End If
+            Else
+                Me.DataGridView2.Rows(n).DefaultCellStyle.BackColor = Color.White
             End If
 
         Next
@@ -460,6 +464,8 @@ Partial Public Class FrmHS16
                     Me.DataGridView3.Rows(n).DefaultCellStyle.BackColor = Color.White
                     FV3 = FV3 + 1
                 End If
+            Else
+                Me.DataGridView3.Rows(n).DefaultCellStyle.BackColor = Color.White
             End If
 
         Next
@@ -480,6 +486,8 @@ Partial Public Class FrmHS16
                     Me.DataGridView4.Rows(n).DefaultCellStyle.BackColor = Color.White
                     FV4 = FV4 + 1
                 End If
+            Else
+                Me.DataGridView4.Rows(n).DefaultCellStyle.BackColor = Color.White
             End If
 
         Next
@@ -500,6 +508,8 @@ Partial Public Class FrmHS16
                     Me.DataGridView5.Rows(n).DefaultCellStyle.BackColor = Color.White
                     FV5 = FV5 + 1
                 End If
+            Else
+                Me.DataGridView5.Rows(n).DefaultCellStyle.BackColor = Color.White
             End If
 
         Next
@@ -519,6 +529,8 @@ Partial Public Class FrmHS16
                     Me.DataGridView6.Rows(n).DefaultCellStyle.BackColor = Color.White
                     FV6 = FV6 + 1
                 End If
+            Else
+                Me.DataGridView6.Rows(n).DefaultCellStyle.BackColor = Color.White
             End If
 
         Next
@@ -537,6 +549,8 @@ Partial Public Class FrmHS16
                     Me.DataGridView7.Rows(n).DefaultCellStyle.BackColor = Color.White
                     FV7 = FV7 + 1
                 End If
+            Else
+                Me.DataGridView7.Rows(n).DefaultCellStyle.BackColor = Color.White
             End If
 
         Next
@@ -556,6 +570,8 @@ Partial Public Class FrmHS16
                     Me.DataGridView8.Rows(n).DefaultCellStyle.BackColor = Color.White
                     FV8 = FV8 + 1
                 End If
+            Else
+                Me.DataGridView8.Rows(n).DefaultCellStyle.BackColor = Color.White
             End If
 
         Next
@@ -575,6 +591,8 @@ Partial Public Class FrmHS16
                     Me.DataGridView9.Rows(n).DefaultCellStyle.BackColor = Color.White
                     FV9 = FV9 + 1
                 End If
+            Else
+                Me.DataGridView9.Rows(n).DefaultCellStyle.BackColor = Color.White
             End If
 
         Next
