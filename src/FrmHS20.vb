@@ -131,7 +131,7 @@ Public Class FrmHS20
             End If
             ' Val yields 0 for empty or non-numeric text ("abc" gives 0, "12abc" gives 12), so
             ' this also rejects unparsable quantities.
-            If Val(TextBox1.Text) = 0 Then
+            If Val(TextBox1.Text) <= 0 Then
                 MsgBox("La cantidad debe ser mayor a cero", MsgBoxStyle.Information, "HACCP - Ejemplo")
                 Exit Sub
             End If
