@@ -480,6 +480,9 @@ Public Class FrmMS
             Me.BtnNuevo.Text = "&Nuevo Registro"
             ' LlenarTexto restores the stored values and, when a row exists for CodigoU, resets
             ' the caption to Modificar Registro.
+            Me.TextBox1.Text = ""
+            Me.TextBox2.Text = ""
+            Me.CheckBox1.Checked = False
             LlenarTexto()
             Me.TextBox1.ReadOnly = True
             Me.TextBox2.ReadOnly = True
