@@ -39,7 +39,7 @@ Public Class FrmViHS10
         Else
             Me.TxMeCo.Enabled = False
             Me.BtnCancelar.Text = "&Cerrar"
-            Me.TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value
+            Me.TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
             '=== POSICIONA ===
             If FrmAPPCC.DgConsulta.CurrentRow.Cells(4).Value = True Then
                 Me.TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
