@@ -91,7 +91,7 @@ Public Class FrmViHS16
             TxMeCo.ReadOnly = True
             DataGridView1.Enabled = True
             BtnCancelar.Text = "&Cerrar"
-            TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value
+            TxMeCo.Text = DataGridView1.CurrentRow.Cells(4).Value.ToString
             BtnVisar.Text = "&Visar o Modificar visado"
         End If
     End Sub
@@ -151,12 +151,14 @@ Public Class FrmViHS16
     Private Sub BtnVisar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnVisar.Click
         If BtnVisar.Text = "&Visar o Modificar visado" Then
             BtnVisar.Text = "&Guardar cambios"
+            BtnCancelar.Text = "&Cancelar"
             ' The grid is locked while editing so that id cannot move to another row before
             ' saving.
             DataGridView1.Enabled = False
             TxMeCo.ReadOnly = False
         Else
             BtnVisar.Text = "&Visar o Modificar visado"
+            BtnCancelar.Text = "&Cerrar"
             DataGridView1.Enabled = True
             TxMeCo.ReadOnly = True
             ' Ends the grid's edit of the shown row, which would otherwise keep the measure below
