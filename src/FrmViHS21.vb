@@ -164,13 +164,19 @@ Public Class FrmViHS21
 
     End Sub
     Private Sub llenartexto()
-        ' With no rows in the month the fields and id keep their previous values.
+        ' With no rows in the month the fields and id are cleared.
         If DgQuejas.Rows.Count - 1 >= 0 Then
             MEFECHA.Text = DgQuejas.CurrentRow.Cells(2).Value
             TxOB.Text = DgQuejas.CurrentRow.Cells(4).Value
             TxCliente.Text = DgQuejas.CurrentRow.Cells(3).Value
             TxMC.Text = DgQuejas.CurrentRow.Cells(5).Value
             id = DgQuejas.CurrentRow.Cells(0).Value
+        Else
+            MEFECHA.Text = ""
+            TxOB.Text = ""
+            TxCliente.Text = ""
+            TxMC.Text = ""
+            id = 0
         End If
     End Sub
     Private Sub BtnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancelar.Click
