@@ -492,9 +492,9 @@ Public Class FrmViMS
             ' approval flag.
             TxMeCo.ReadOnly = True
             BtnCancelar.Text = "&Cerrar"
-            TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value
+            TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
             If FrmAPPCC.DgConsulta.CurrentRow.Cells(4).Value = True Then
-                TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value
+                TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
                 BtnVisar.Text = "&Modificar Visado"
             Else
                 BtnVisar.Text = "&Visar"
