@@ -450,6 +450,9 @@ Public Class FrmHEU
                 ' edits, which are saved on the next line.
                 NuevoControl()
 
+                Me.HEUBindingSource.EndEdit()
+                Me.HEUBindingSource2.EndEdit()
+                Me.HEUBindingSource3.EndEdit()
                 Me.HEUTableAdapter.Update(Me.AppccDataSet.HEU)
                 Me.ControlTableAdapter.Update(Me.AppccDataSet.Control)
                 Me.ControlTableAdapter.Fill(Me.AppccDataSet.Control)

@@ -164,6 +164,7 @@ Public Class FrmHS03
                 BtnNuevo.Text = "&Modificar Registro"
                 NuevoControl()
 
+                Me.HS03BindingSource.EndEdit()
                 Me.HS03TableAdapter.Update(Me.AppccDataSet.HS03)
                 Me.ControlTableAdapter.Update(Me.AppccDataSet.Control)
                 Me.ControlTableAdapter.Fill(Me.AppccDataSet.Control)

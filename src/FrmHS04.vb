@@ -293,6 +293,9 @@ Public Class FrmHS04
                 ' NuevoControl only adds today's Control rows to the dataset. The Control Update
                 ' below is what stores them.
                 NuevoControl()
+                Me.BindingSource.EndEdit()
+                Me.BindingSource2.EndEdit()
+                Me.BindingSource3.EndEdit()
                 Me.HS04TableAdapter.Update(Me.AppccDataSet.HS04)
                 Me.ControlTableAdapter.Update(Me.AppccDataSet.Control)
                 Me.ControlTableAdapter.Fill(Me.AppccDataSet.Control)

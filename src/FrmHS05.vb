@@ -285,6 +285,8 @@ Public Class FrmHS05
 
                 BtnNuevo.Text = "&Modificar Registro"
                 NuevoControl()
+                HS05BindingSource1.EndEdit()
+                HS05BindingSource2.EndEdit()
                 HS05TableAdapter.Update(AppccDataSet.HS05)
                 ControlTableAdapter.Update(AppccDataSet.Control)
                 ControlTableAdapter.Fill(AppccDataSet.Control)

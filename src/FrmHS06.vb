@@ -139,6 +139,7 @@ Public Class FrmHS06
                 NuevoControl()
                 TextBox1.Enabled = False
                 ComboBox1.Enabled = False
+                BindingSource.EndEdit()
                 HS061TableAdapter.Update(AppccDataSet.HS061)
                 ControlTableAdapter.Update(AppccDataSet.Control)
                 ControlTableAdapter.Fill(AppccDataSet.Control)

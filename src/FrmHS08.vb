@@ -228,6 +228,7 @@ Public Class FrmHS08
                 BtnNuevoEx.Text = "&Nueva Exposición"
                 BtnModEx.Text = "&Modificar Exposición"
                 BtnModAsis.Text = "&Modificar Asistencia"
+                BindingSource2.EndEdit()
                 For Each vacia As DataRow In APPCCDataSet.HS08.Select("Trim(IsNull(Nombre, '')) = ''")
                     vacia.Delete()
                 Next

@@ -79,6 +79,7 @@ Public Class FrmHS12
 
                 NuevoControl()
 
+                BindingSource.EndEdit()
                 HS12TableAdapter.Update(APPCCDataSet.HS12)
                 ControlTableAdapter.Update(APPCCDataSet.Control)
                 ControlTableAdapter.Fill(APPCCDataSet.Control)

@@ -73,6 +73,7 @@ Public Class FrmHS15
                 ' NuevoControl must run before the saves below, because the new Control row it
                 ' adds is only stored by the Control update that follows.
                 NuevoControl()
+                BindingSource.EndEdit()
                 HS15TableAdapter.Update(APPCCDataSet.HS15)
                 ControlTableAdapter.Update(APPCCDataSet.Control)
                 ControlTableAdapter.Fill(APPCCDataSet.Control)

@@ -234,6 +234,15 @@ Partial Public Class FrmHS16
                 ' NuevoControl runs before the Update calls, so whatever it changes in the data
                 ' set is written in the same pass.
                 NuevoControl()
+                Me.BindingSource1.EndEdit()
+                Me.BindingSource2.EndEdit()
+                Me.BindingSource3.EndEdit()
+                Me.BindingSource4.EndEdit()
+                Me.BindingSource5.EndEdit()
+                Me.BindingSource6.EndEdit()
+                Me.BindingSource7.EndEdit()
+                Me.BindingSource8.EndEdit()
+                Me.BindingSource9.EndEdit()
                 Me.HS16TableAdapter.Update(Me.APPCCDataSet.HS16)
                 Me.ControlTableAdapter.Update(Me.APPCCDataSet.Control)
                 ' Reloading after the updates makes both tables reflect what the database now
