@@ -39,7 +39,7 @@ Public Class FrmViHS11
         Else
             TxMeCo.Enabled = False
             BtnCancelar.Text = "&Cerrar"
-            TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value
+            TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
             If FrmAPPCC.DgConsulta.CurrentRow.Cells(4).Value = True Then
                 TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
                 BtnVisar.Text = "&Modificar Visado"

@@ -43,7 +43,7 @@ Public Class FrmViHS12
             Me.TxMeCo.Enabled = False
             Me.BtnCancelar.Text = "&Cerrar"
 
-            Me.TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells.Item(7).Value
+            Me.TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells.Item(7).Value.ToString
 
             If FrmAPPCC.DgConsulta.CurrentRow.Cells.Item(4).Value = True Then
                 Me.TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells.Item(7).Value.ToString
