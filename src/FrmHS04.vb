@@ -262,6 +262,7 @@ Public Class FrmHS04
         ElseIf BtnCancelar.Text = "&Cancelar" Then
             BtnCancelar.Text = "&Cerrar"
             BtnNuevo.Text = "&Modificar Registro"
+            Button1.Enabled = False
             DGHEU1.Enabled = False
             DgHEU2.Enabled = False
             DgHEU3.Enabled = False
@@ -286,6 +287,7 @@ Public Class FrmHS04
             If faltaobservacion = 0 Then
                 BtnCancelar.Text = "&Cerrar"
                 x = 1
+                Button1.Enabled = False
                 DGHEU1.Enabled = False
                 DgHEU2.Enabled = False
                 DgHEU3.Enabled = False

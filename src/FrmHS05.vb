@@ -70,6 +70,7 @@ Public Class FrmHS05
         ElseIf BtnCancelar.Text = "&Cancelar" Then
             BtnCancelar.Text = "&Cerrar"
             BtnNuevo.Text = "&Modificar Registro"
+            Button1.Enabled = False
 
             DgHS051.Enabled = False
             DgHS052.Enabled = False
@@ -280,6 +281,7 @@ Public Class FrmHS05
             If faltaobservacion = 0 Then
                 BtnCancelar.Text = "&Cerrar"
                 x = 1
+                Button1.Enabled = False
                 DgHS051.Enabled = False
                 DgHS052.Enabled = False
 
