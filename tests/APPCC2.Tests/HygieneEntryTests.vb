@@ -223,6 +223,7 @@ Public Class HygieneEntryTests
         f.DgHEU3.Rows(0).Cells(4).Value = "Oxidado"
         f.BtnNuevo.PerformClick()
         Assert.Single(Messages)
+        Assert.False(f.Button1.Enabled)
         Assert.Equal(36, Stored().HEU.Rows.Count)
         AssertControl(CodigoVHEU1, "HS - AP - 09 - 1", True, 7)
         AssertControl(CodigoVHEU2, "HS - AP - 09 - 2", True, 7)

@@ -90,6 +90,8 @@ Public Class RecordsTests
             check.Item1.Text = check.Item2
             Assert.Equal(1, a.DgHS08.Rows.Count)
         Next
+        a.TextBox2.Text = "41234567 x"
+        Assert.Equal(1, a.DgHS08.Rows.Count)
         a.ComboBox1.SelectedIndex = 2
         Assert.Equal(0, a.DgHS08.Rows.Count)
         a.ComboBox1.SelectedIndex = 1
@@ -128,6 +130,8 @@ Public Class RecordsTests
         TypeInList(" ", 1, False)
         Assert.Equal({"Grifo del lavadero"}, Names())
         Assert.Equal(1, d.APPCCDataSet.Datos.Rows.Count)
+        d.TextBox1.Text = "Pozo"
+        Assert.Empty(Names())
         d.Button2.PerformClick()
         Assert.True(h.Enabled)
         Assert.Equal({"Grifo del lavadero"}, h.Textbox1.Items.Cast(Of String))

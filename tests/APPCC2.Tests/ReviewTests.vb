@@ -195,6 +195,11 @@ Public Class ReviewTests
         ClickRow(f.DataGridView1, 1)
         Assert.Equal("No cumple. Basura", f.Txr.Text)
         f.BtnVisar.PerformClick()
+        f.TxMeCo.Text = "Otra medida"
+        f.BtnCancelar.PerformClick()
+        Assert.True(f.Visible)
+        Assert.Equal("", f.TxMeCo.Text)
+        f.BtnVisar.PerformClick()
         f.TxMeCo.Text = "Retirar la basura"
         f.BtnVisar.PerformClick()
         Assert.True(Listed(code).Cells(4).Value)
@@ -239,6 +244,12 @@ Public Class ReviewTests
         f.BtnVisar.PerformClick()
         Assert.True(Listed("HS21").Cells(4).Value)
         Assert.Equal("Hay 0 sin visar", Listed("HS21").Cells(7).Value)
+        f.BtnAnterior.PerformClick()
+        Assert.Equal("", f.TxOB.Text)
+        f.BtnVisar.PerformClick()
+        f.TxMC.Text = "Otra medida"
+        f.BtnVisar.PerformClick()
+        Assert.Equal({"Disculpas y reposición", "Revisar el horno"}, f.APPCCDataSet.HS21.Rows.Cast(Of DataRow)().Select(Function(r) r("MC")).OrderBy(Function(m) m))
     End Sub
 
     <Fact>

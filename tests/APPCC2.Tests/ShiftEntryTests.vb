@@ -134,13 +134,15 @@ Public Class ShiftEntryTests
         f.Button2.PerformClick()
         TypeInList("Transportes Sur")
         f.BtnNuevo.PerformClick()
-        Assert.Equal({"Seleccione un Producto", "Seleccione un Transportista", "La cantidad debe ser mayor a cero"}, Messages)
+        f.TextBox1.Text = "-25"
+        f.BtnNuevo.PerformClick()
+        Assert.Equal({"Seleccione un Producto", "Seleccione un Transportista", "La cantidad debe ser mayor a cero", "La cantidad debe ser mayor a cero"}, Messages)
         Assert.Empty(Stored().HS20.Rows)
         f.TextBox1.Text = "25"
         f.TextBox2.Text = "ABC-123"
         f.TextBox4.Text = "Arequipa"
         f.BtnNuevo.PerformClick()
-        Assert.Equal(3, Messages.Count)
+        Assert.Equal(4, Messages.Count)
         Assert.Equal("&Nuevo Registro", f.BtnNuevo.Text)
         Dim row = Stored().HS20.Rows.Cast(Of DataRow)().Single()
         Assert.Equal({Date.Today, 25, "Pan de molde", "Transportes Sur", "ABC-123", "Arequipa", "Administrador"},
