@@ -30,7 +30,7 @@ Public Class FrmViHEU
             TxMeCo.Enabled = False
             BtnCancelar.Text = "&Cerrar"
             ' Cancelling restores the saved measure from the main query.
-            TxMeCo.Text = Convert.ToString(FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value)
+            TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
             If FrmAPPCC.DgConsulta.CurrentRow.Cells(4).Value = True Then
                 TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value
                 BtnVisar.Text = "&Modificar Visado"

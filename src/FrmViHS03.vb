@@ -24,7 +24,7 @@ Public Class FrmViHS03
         Else
             TxMeCo.Enabled = False
             BtnCancelar.Text = "&Cerrar"
-            TxMeCo.Text = Convert.ToString(FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value)
+            TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
             If FrmAPPCC.DgConsulta.CurrentRow.Cells(4).Value = True Then
                 TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value
                 BtnVisar.Text = "&Modificar Visado"

@@ -81,7 +81,7 @@ Public Class FrmViHS04
             TxMeCo.Enabled = False
 
             BtnCancelar.Text = "&Cerrar"
-            TxMeCo.Text = Convert.ToString(FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value)
+            TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
             If FrmAPPCC.DgConsulta.CurrentRow.Cells(4).Value = True Then
                 TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value
                 BtnVisar.Text = "&Modificar Visado"

@@ -70,7 +70,7 @@ Public Class FrmViHS06
         Else
             TxMeCo.Enabled = False
             BtnCancelar.Text = "&Cerrar"
-            TxMeCo.Text = ""
+            TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value.ToString
             If FrmAPPCC.DgConsulta.CurrentRow.Cells(4).Value = True Then
                 TxMeCo.Text = FrmAPPCC.DgConsulta.CurrentRow.Cells(7).Value
                 BtnVisar.Text = "&Modificar Visado"
