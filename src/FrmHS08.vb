@@ -177,6 +177,14 @@ Public Class FrmHS08
                 TxTT.Enabled = False
                 TxDur.Enabled = False
                 TxLE.Enabled = False
+                ' Eliminar deletes the session being edited; a new one, never saved, has no row.
+                For i As Integer = 0 To APPCCDataSet.Exposicion.Rows.Count - 1
+                    If APPCCDataSet.Exposicion.Rows(i).Item("Codigo").ToString = CodigoA Then APPCCDataSet.Exposicion.Rows(i).Delete()
+                Next
+                ExposicionTableAdapter.Update(APPCCDataSet.Exposicion)
+                ExposicionTableAdapter.Fill(APPCCDataSet.Exposicion)
+                Fila = APPCCDataSet.Exposicion.Rows.Count - 1
+                LlenarTexto()
             End If
         End If
 
@@ -235,6 +243,7 @@ Public Class FrmHS08
                 ' The attendance edits are saved, then HS08 is reloaded from the database.
                 HS08TableAdapter.Update(APPCCDataSet.HS08)
                 HS08TableAdapter.Fill(APPCCDataSet.HS08)
+                DgHS08.Enabled = False
             End If
         End If
     End Sub
