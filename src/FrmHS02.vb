@@ -135,6 +135,10 @@ Public Class FrmHS02
 
         Dim registro As APPCCDataSet1.HS02Row
 
+        ' A modified reading replaces the one saved before under CodigoU, as NuevoControl does.
+        For i = 0 To APPCCDataSet.HS02.Rows.Count - 1
+            If APPCCDataSet.HS02.Rows(i).Item("Codigo") = CodigoU Then APPCCDataSet.HS02.Rows(i).Delete()
+        Next
         registro = APPCCDataSet.HS02.NewHS02Row()
         registro.Codigo = CodigoU
         registro.PtoTM = Textbox1.Text
