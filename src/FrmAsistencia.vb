@@ -27,13 +27,13 @@ Public Class FrmAsistencia
     Dim FAr As String
     Dim FAs As String
     ' Single quotes are doubled so a typed apostrophe stays inside the LIKE literal.
-    FC = " And (Nombre like '%" & Replace(TextBox1.Text, "'", "''") & "%')"
+    FC = " And (Nombre like '%" & FrmDatos.EscaparLike(TextBox1.Text) & "%')"
     Fil = " And (DNI = " & Str(Val(TextBox2.Text)) & ")"
     ' An empty or zero DNI box turns the equality clause, e.g. "DNI = 0", into " And (DNI > 0)",
     ' which keeps every row with a positive DNI.
     If Val(TextBox2.Text) <= 0 Then Fil = " And (DNI > " & Val(TextBox2.Text) & ")"
-    F = " And (Cargo like '%" & Replace(TextBox3.Text, "'", "''") & "%')"
-    FAr = " And (Area like '%" & Replace(TextBox4.Text, "'", "''") & "%')"
+    F = " And (Cargo like '%" & FrmDatos.EscaparLike(TextBox3.Text) & "%')"
+    FAr = " And (Area like '%" & FrmDatos.EscaparLike(TextBox4.Text) & "%')"
     If ComboBox1.Text = ComboBox1.Items(0) Then
       FAs = ""
     Else

@@ -62,11 +62,11 @@ Partial Public Class FrmConsulta
             ' Doubling each single quote keeps user text inside the quoted LIKE literal. For
             ' example, O'Neil becomes O''Neil. An empty box gives '%%', which puts no text
             ' restriction on the field.
-            FiltroExpositor = " And (Expositor like '%" & Replace(Me.TxEx1.Text, "'", "''") & "%')"
-            FiltroLugarE = " And (LugarE like '%" & Replace(Me.TxLugarE1.Text, "'", "''") & "%')"
-            FiltroDuracion = " And (Duración like '%" & Replace(TxDur1.Text, "'", "''") & "%')"
-            FiltroResponsable = " And (Responsable like '%" & Replace(TxRes1.Text, "'", "''") & "%')"
-            FiltroTemasTra = " And (TemasTra like '%" & Replace(TxTT1.Text, "'", "''") & "%')"
+            FiltroExpositor = " And (Expositor like '%" & FrmDatos.EscaparLike(Me.TxEx1.Text) & "%')"
+            FiltroLugarE = " And (LugarE like '%" & FrmDatos.EscaparLike(Me.TxLugarE1.Text) & "%')"
+            FiltroDuracion = " And (Duración like '%" & FrmDatos.EscaparLike(TxDur1.Text) & "%')"
+            FiltroResponsable = " And (Responsable like '%" & FrmDatos.EscaparLike(TxRes1.Text) & "%')"
+            FiltroTemasTra = " And (TemasTra like '%" & FrmDatos.EscaparLike(TxTT1.Text) & "%')"
 
             ' The lower bound is the picker's date alone, as records are dated at midnight; the
             ' report bounds keep only the date too.
@@ -127,7 +127,7 @@ Partial Public Class FrmConsulta
             ' codigoCMS comes only from Labeles. When it is empty, the pattern is '%%' and no code
             ' restriction applies.
             Codigo1 = " And (Codigo like '%" & codigoCMS & "%')"
-            Informe1 = " And (Informe like '%" & Replace(TextBox8.Text, "'", "''") & "%')"
+            Informe1 = " And (Informe like '%" & FrmDatos.EscaparLike(TextBox8.Text) & "%')"
             Sat1 = ""
             ' Index 0 means any result, 1 keeps satisfactory rows and 2 keeps unsatisfactory ones.
             ' Any other index, including -1 with nothing selected, adds no condition.
@@ -150,7 +150,7 @@ Partial Public Class FrmConsulta
         Else
 
             Codigo2 = " And (Codigo like '%" & codigoCMS & "%')"
-            Informe2 = " And (Informe like '%" & Replace(TextBox8.Text, "'", "''") & "%')"
+            Informe2 = " And (Informe like '%" & FrmDatos.EscaparLike(TextBox8.Text) & "%')"
             Sat2 = ""
             If ComboBox4.SelectedIndex = 0 Then
                 Sat2 = ""
@@ -211,7 +211,7 @@ Partial Public Class FrmConsulta
                     dia = 30
                 End If
             End If
-            Informe1 = " And (Informe like '%" & Replace(TextBox23.Text, "'", "''") & "%')"
+            Informe1 = " And (Informe like '%" & FrmDatos.EscaparLike(TextBox23.Text) & "%')"
             Sat1 = ""
             If ComboBox8.SelectedIndex = 0 Then
                 Sat1 = ""
@@ -239,7 +239,7 @@ Partial Public Class FrmConsulta
             ConsultaBindingSource.Filter = FiltroEnlace & FiltroEnlace2 & Informe1 & Sat1 & Vis1
 
         Else
-            Informe2 = " And (Informe like '%" & Replace(TextBox23.Text, "'", "''") & "%')"
+            Informe2 = " And (Informe like '%" & FrmDatos.EscaparLike(TextBox23.Text) & "%')"
             Sat2 = ""
             If ComboBox8.SelectedIndex = 0 Then
                 Sat2 = ""

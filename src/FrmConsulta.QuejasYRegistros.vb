@@ -54,9 +54,9 @@ Partial Public Class FrmConsulta
             End If
             ' Single quotes are doubled so that text with an apostrophe stays inside the quoted
             ' LIKE literal. An empty box gives '%%', which adds no restriction.
-            FilCli = " And (Cliente like '%" & Replace(TextBox9.Text, "'", "''") & "%')"
-            FilOb = " And (Observación like '%" & Replace(TextBox10.Text, "'", "''") & "%')"
-            FilMC = " And (MC like '%" & Replace(TextBox11.Text, "'", "''") & "%')"
+            FilCli = " And (Cliente like '%" & FrmDatos.EscaparLike(TextBox9.Text) & "%')"
+            FilOb = " And (Observación like '%" & FrmDatos.EscaparLike(TextBox10.Text) & "%')"
+            FilMC = " And (MC like '%" & FrmDatos.EscaparLike(TextBox11.Text) & "%')"
 
 
             FilVi = ""
@@ -87,9 +87,9 @@ Partial Public Class FrmConsulta
 
         Else
 
-            FilCli = " And (Cliente like '%" & Replace(TextBox9.Text, "'", "''") & "%')"
-            FilOb = " And (Observación like '%" & Replace(TextBox10.Text, "'", "''") & "%')"
-            FilMC = " And (MC like '%" & Replace(TextBox11.Text, "'", "''") & "%')"
+            FilCli = " And (Cliente like '%" & FrmDatos.EscaparLike(TextBox9.Text) & "%')"
+            FilOb = " And (Observación like '%" & FrmDatos.EscaparLike(TextBox10.Text) & "%')"
+            FilMC = " And (MC like '%" & FrmDatos.EscaparLike(TextBox11.Text) & "%')"
 
             FilVi = ""
             If ComboBox5.SelectedIndex = 0 Then

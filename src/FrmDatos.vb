@@ -259,7 +259,7 @@ Public Class FrmDatos
     ''' brackets are wrapped in brackets, and a quote is doubled so it cannot end the string. For
     ''' example, "50%" becomes "50[%]" and "a'b" becomes "a''b".
     ''' </summary>
-    Private Function EscaparLike(ByVal texto As String) As String
+    Friend Shared Function EscaparLike(ByVal texto As String) As String
         Dim sb As New System.Text.StringBuilder
         For Each c As Char In texto
             Select Case c

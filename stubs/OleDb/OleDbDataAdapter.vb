@@ -25,9 +25,13 @@ Namespace Global.System.Data.OleDb
         ''' <summary>
         ''' Rewrites Jet's #m/d/yyyy# date literals as the text SQLite stores for that date at midnight. Jet reads
         ''' them month first, and day first only where the month would be over 12: #12/31/2026# and #31/12/2026#
-        ''' both become '2026-12-31 00:00:00'. ? parameters, [names], like '%x%' and = True pass unchanged.
+        ''' both become '2026-12-31 00:00:00'. In a like pattern Jet's [c], the character c itself, becomes c, or \%
+        ''' with escape '\' for %. ? parameters, [names], like '%x%' and = True pass unchanged.
         ''' </summary>
         Private Shared Function FromJet(ByVal sql As String) As String
+            sql = Regex.Replace(sql, "like '((?:[^']|'')*)'",
+                Function(m As Match) "like '" & Regex.Replace(m.Groups(1).Value.Replace("\", "\\"), "\[([*%\[\]])\]",
+                    Function(c As Match) If(c.Groups(1).Value = "%", "\%", c.Groups(1).Value)) & "' escape '\'")
             Return Regex.Replace(sql, "#(\d{1,2})/(\d{1,2})/(\d{4})#",
                 Function(m As Match)
                     Dim first As Integer = CInt(m.Groups(1).Value)
