@@ -84,6 +84,10 @@ Public Class DataTests
         Dim row = Assert.Single(ListRows("HS - AP - 02"))
         Assert.True(row("Satisfactorio"))
         Assert.Equal(Date.Today.Date & "HS02", row("Control_Codigo"))
+        f.BtnNuevo.PerformClick()
+        f.MaskedTextBox1.Text = "05"
+        f.BtnNuevo.PerformClick()
+        Assert.Equal(0.5, Assert.Single(f.APPCCDataSet.HS02.Rows.Cast(Of DataRow)())("Lectura"))
     End Sub
 
     <Fact>

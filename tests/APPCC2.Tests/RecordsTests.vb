@@ -40,6 +40,14 @@ Public Class RecordsTests
         Assert.Equal("Sala de reuniones", f.TxLE.Text)
         f.BtnSiguiente.PerformClick()
         Assert.Equal("Lic. Rojas", f.TxEx.Text)
+        f.BtnNuevoEx.PerformClick()
+        f.TxEx.Text = "Sin guardar"
+        f.BtnModEx.PerformClick()
+        Assert.Equal("Lic. Rojas", f.TxEx.Text)
+        f.BtnModEx.PerformClick()
+        f.BtnModEx.PerformClick()
+        Assert.Equal("Ing. Pérez", f.TxEx.Text)
+        Assert.Equal("Ing. Pérez", Assert.Single(f.APPCCDataSet.Exposicion.Rows.Cast(Of DataRow)())("Expositor"))
     End Sub
 
     ' "Modificar Asistencia", the attendees typed one below the other from the last row, each line
@@ -53,6 +61,7 @@ Public Class RecordsTests
         Next
         f.BtnModAsis.PerformClick()
         Assert.Equal("&Modificar Asistencia", f.BtnModAsis.Text)
+        Assert.False(f.DgHS08.Enabled)
     End Sub
 
     <Fact>

@@ -145,6 +145,8 @@ Public Class ReportTests
         c.DtQC2.Value = New Date(2024, 3, 6)
         c.Button17.PerformClick()
         Assert.Equal({"Queja del 05/03/2024"}, Filas(Forms.FrmVistaQC.ReportViewer1, "Observación"))
+        c.TextBox10.Text = "["
+        Assert.Equal(0, c.DgQC.Rows.Count)
     End Sub
 
     <Fact>
